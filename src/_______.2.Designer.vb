@@ -1,0 +1,52 @@
+Partial Class メール送信画面フォーム
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ButtonEx12 As rennenex.ButtonEx
+    Public WithEvents ButtonEx13 As rennenex.ButtonEx
+    Public WithEvents ButtonEx14 As rennenex.ButtonEx
+    Public WithEvents ButtonEx15 As rennenex.ButtonEx
+    Public WithEvents ButtonEx66 As rennenex.ButtonEx
+    Public WithEvents ButtonEx67 As rennenex.ButtonEx
+    Public WithEvents ButtonEx96 As rennenex.ButtonEx
+    Public WithEvents ButtonEx97 As rennenex.ButtonEx
+    Public WithEvents ButtonEx98 As rennenex.ButtonEx
+    Public WithEvents ButtonEx99 As rennenex.ButtonEx
+    Public WithEvents ButtonEx100 As rennenex.ButtonEx
+    Public WithEvents ButtonEx101 As rennenex.ButtonEx
+    Public WithEvents ButtonEx102 As rennenex.ButtonEx
+    Public WithEvents ButtonEx103 As rennenex.ButtonEx
+    Public WithEvents ButtonEx104 As rennenex.ButtonEx
+    Public WithEvents ButtonEx105 As rennenex.ButtonEx
+    Public WithEvents ButtonEx106 As rennenex.ButtonEx
+    Public WithEvents ButtonEx107 As rennenex.ButtonEx
+    Public WithEvents ButtonEx108 As rennenex.ButtonEx
+    Public WithEvents ButtonEx109 As rennenex.ButtonEx
+    Public WithEvents ButtonEx110 As rennenex.ButtonEx
+    Public WithEvents ButtonEx111 As rennenex.ButtonEx
+    Public WithEvents ButtonEx112 As rennenex.ButtonEx
+    Public WithEvents ButtonEx113 As rennenex.ButtonEx
+    Public WithEvents ButtonEx114 As rennenex.ButtonEx
+    Public WithEvents ButtonEx115 As rennenex.ButtonEx
+    Public WithEvents ButtonEx116 As rennenex.ButtonEx
+    Public WithEvents ButtonEx117 As rennenex.ButtonEx
+    Public WithEvents ButtonEx118 As rennenex.ButtonEx
+    Public WithEvents ButtonEx119 As rennenex.ButtonEx
+    Public WithEvents ButtonEx120 As rennenex.ButtonEx
+    Public WithEvents ButtonEx121 As rennenex.ButtonEx
+    Public WithEvents ButtonEx122 As rennenex.ButtonEx
+    Public WithEvents ButtonEx123 As rennenex.ButtonEx
+    Public WithEvents ButtonEx124 As rennenex.ButtonEx
+    Public WithEvents ButtonEx125 As rennenex.ButtonEx
+    Public WithEvents ButtonEx126 As rennenex.ButtonEx
+    Public WithEvents ButtonEx127 As rennenex.ButtonEx
+    Public WithEvents ButtonEx128 As rennenex.ButtonEx
+    Public WithEvents ButtonEx129 As rennenex.ButtonEx
+    Public WithEvents ButtonEx130 As rennenex.ButtonEx
+    Public WithEvents ButtonEx131 As rennenex.ButtonEx
+    Public WithEvents ButtonEx132 As rennenex.ButtonEx
+    Public WithEvents ButtonEx133 As rennenex.ButtonEx
+    Public WithEvents ButtonEx134 As rennenex.ButtonEx
+    Public WithEvents ButtonEx135 As rennenex.ButtonEx
+    Public WithEvents ButtonEx136 As rennenex.ButtonEx
+    Public WithEvents ButtonEx137 As rennenex.ButtonEx
+End Class

@@ -1,0 +1,55 @@
+Partial Class メール送信画面フォーム
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents Send As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents textBody As System.Windows.Forms.TextBox
+    Public WithEvents textSubject As System.Windows.Forms.TextBox
+    Public WithEvents textToAddress As System.Windows.Forms.TextBox
+    Private WithEvents Button197 As System.Windows.Forms.Button
+    Public WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Private WithEvents Button198 As System.Windows.Forms.Button
+    Public WithEvents ButtonEx2 As rennenex.ButtonEx
+    Public WithEvents ButtonEx3 As rennenex.ButtonEx
+    Public WithEvents ButtonEx4 As rennenex.ButtonEx
+    Public WithEvents ButtonEx7 As rennenex.ButtonEx
+    Public WithEvents ButtonEx6 As rennenex.ButtonEx
+    Public WithEvents ButtonEx5 As rennenex.ButtonEx
+    Public WithEvents ButtonEx8 As rennenex.ButtonEx
+    Public WithEvents ButtonEx9 As rennenex.ButtonEx
+    Public WithEvents ButtonEx10 As rennenex.ButtonEx
+    Public WithEvents ButtonEx86 As rennenex.ButtonEx
+    Public WithEvents ButtonEx87 As rennenex.ButtonEx
+    Public WithEvents ButtonEx88 As rennenex.ButtonEx
+    Public WithEvents ButtonEx89 As rennenex.ButtonEx
+    Public WithEvents ButtonEx90 As rennenex.ButtonEx
+    Public WithEvents ButtonEx91 As rennenex.ButtonEx
+    Public WithEvents ButtonEx92 As rennenex.ButtonEx
+    Public WithEvents ButtonEx93 As rennenex.ButtonEx
+    Public WithEvents ButtonEx94 As rennenex.ButtonEx
+    Public WithEvents ButtonEx95 As rennenex.ButtonEx
+    Public WithEvents ButtonEx76 As rennenex.ButtonEx
+    Public WithEvents ButtonEx77 As rennenex.ButtonEx
+    Public WithEvents ButtonEx78 As rennenex.ButtonEx
+    Public WithEvents ButtonEx79 As rennenex.ButtonEx
+    Public WithEvents ButtonEx80 As rennenex.ButtonEx
+    Public WithEvents ButtonEx81 As rennenex.ButtonEx
+    Public WithEvents ButtonEx82 As rennenex.ButtonEx
+    Public WithEvents ButtonEx83 As rennenex.ButtonEx
+    Public WithEvents ButtonEx84 As rennenex.ButtonEx
+    Public WithEvents ButtonEx85 As rennenex.ButtonEx
+    Public WithEvents ButtonEx68 As rennenex.ButtonEx
+    Public WithEvents ButtonEx69 As rennenex.ButtonEx
+    Public WithEvents ButtonEx70 As rennenex.ButtonEx
+    Public WithEvents ButtonEx71 As rennenex.ButtonEx
+    Public WithEvents ButtonEx72 As rennenex.ButtonEx
+    Public WithEvents ButtonEx73 As rennenex.ButtonEx
+    Public WithEvents ButtonEx74 As rennenex.ButtonEx
+    Public WithEvents ButtonEx75 As rennenex.ButtonEx
+    Public WithEvents ButtonEx56 As rennenex.ButtonEx
+    Public WithEvents ButtonEx57 As rennenex.ButtonEx
+    Public WithEvents ButtonEx58 As rennenex.ButtonEx
+End Class

@@ -1,0 +1,52 @@
+Partial Class メール送信画面フォーム
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ButtonEx59 As rennenex.ButtonEx
+    Public WithEvents ButtonEx60 As rennenex.ButtonEx
+    Public WithEvents ButtonEx61 As rennenex.ButtonEx
+    Public WithEvents ButtonEx62 As rennenex.ButtonEx
+    Public WithEvents ButtonEx63 As rennenex.ButtonEx
+    Public WithEvents ButtonEx64 As rennenex.ButtonEx
+    Public WithEvents ButtonEx65 As rennenex.ButtonEx
+    Public WithEvents ButtonEx46 As rennenex.ButtonEx
+    Public WithEvents ButtonEx47 As rennenex.ButtonEx
+    Public WithEvents ButtonEx48 As rennenex.ButtonEx
+    Public WithEvents ButtonEx49 As rennenex.ButtonEx
+    Public WithEvents ButtonEx50 As rennenex.ButtonEx
+    Public WithEvents ButtonEx51 As rennenex.ButtonEx
+    Public WithEvents ButtonEx52 As rennenex.ButtonEx
+    Public WithEvents ButtonEx53 As rennenex.ButtonEx
+    Public WithEvents ButtonEx54 As rennenex.ButtonEx
+    Public WithEvents ButtonEx55 As rennenex.ButtonEx
+    Public WithEvents ButtonEx36 As rennenex.ButtonEx
+    Public WithEvents ButtonEx37 As rennenex.ButtonEx
+    Public WithEvents ButtonEx38 As rennenex.ButtonEx
+    Public WithEvents ButtonEx39 As rennenex.ButtonEx
+    Public WithEvents ButtonEx40 As rennenex.ButtonEx
+    Public WithEvents ButtonEx41 As rennenex.ButtonEx
+    Public WithEvents ButtonEx42 As rennenex.ButtonEx
+    Public WithEvents ButtonEx43 As rennenex.ButtonEx
+    Public WithEvents ButtonEx44 As rennenex.ButtonEx
+    Public WithEvents ButtonEx45 As rennenex.ButtonEx
+    Public WithEvents ButtonEx26 As rennenex.ButtonEx
+    Public WithEvents ButtonEx27 As rennenex.ButtonEx
+    Public WithEvents ButtonEx28 As rennenex.ButtonEx
+    Public WithEvents ButtonEx29 As rennenex.ButtonEx
+    Public WithEvents ButtonEx30 As rennenex.ButtonEx
+    Public WithEvents ButtonEx31 As rennenex.ButtonEx
+    Public WithEvents ButtonEx32 As rennenex.ButtonEx
+    Public WithEvents ButtonEx33 As rennenex.ButtonEx
+    Public WithEvents ButtonEx34 As rennenex.ButtonEx
+    Public WithEvents ButtonEx35 As rennenex.ButtonEx
+    Public WithEvents ButtonEx16 As rennenex.ButtonEx
+    Public WithEvents ButtonEx17 As rennenex.ButtonEx
+    Public WithEvents ButtonEx18 As rennenex.ButtonEx
+    Public WithEvents ButtonEx19 As rennenex.ButtonEx
+    Public WithEvents ButtonEx20 As rennenex.ButtonEx
+    Public WithEvents ButtonEx21 As rennenex.ButtonEx
+    Public WithEvents ButtonEx22 As rennenex.ButtonEx
+    Public WithEvents ButtonEx23 As rennenex.ButtonEx
+    Public WithEvents ButtonEx24 As rennenex.ButtonEx
+    Public WithEvents ButtonEx25 As rennenex.ButtonEx
+    Public WithEvents ButtonEx11 As rennenex.ButtonEx
+End Class

@@ -1,0 +1,52 @@
+Partial Class メール送信画面フォーム
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ButtonEx186 As ButtonEx
+    Public WithEvents ButtonEx187 As ButtonEx
+    Public WithEvents ButtonEx188 As ButtonEx
+    Public WithEvents ButtonEx189 As ButtonEx
+    Public WithEvents ButtonEx190 As ButtonEx
+    Public WithEvents ButtonEx191 As ButtonEx
+    Public WithEvents ButtonEx192 As ButtonEx
+    Public WithEvents ButtonEx193 As ButtonEx
+    Public WithEvents ButtonEx194 As ButtonEx
+    Public WithEvents ButtonEx195 As ButtonEx
+    Public WithEvents ButtonEx196 As ButtonEx
+    Public WithEvents ButtonEx198 As ButtonEx
+    Public WithEvents ButtonEx202 As ButtonEx
+    Public WithEvents ButtonEx203 As ButtonEx
+    Public WithEvents ButtonEx204 As ButtonEx
+    Public WithEvents ButtonEx206 As ButtonEx
+    Public WithEvents ButtonEx207 As ButtonEx
+    Public WithEvents ButtonEx208 As ButtonEx
+    Public WithEvents ButtonEx209 As ButtonEx
+    Public WithEvents ButtonEx215 As ButtonEx
+    Public WithEvents ButtonEx216 As ButtonEx
+    Public WithEvents ButtonEx217 As ButtonEx
+    Public WithEvents ButtonEx219 As ButtonEx
+    Public WithEvents ButtonEx220 As ButtonEx
+    Public WithEvents ButtonEx221 As ButtonEx
+    Public WithEvents ButtonEx222 As ButtonEx
+    Public WithEvents ButtonEx223 As ButtonEx
+    Public WithEvents ButtonEx224 As ButtonEx
+    Public WithEvents ButtonEx225 As ButtonEx
+    Public WithEvents ButtonEx226 As ButtonEx
+    Public WithEvents ButtonEx227 As ButtonEx
+    Public WithEvents ButtonEx228 As ButtonEx
+    Public WithEvents ButtonEx229 As ButtonEx
+    Public WithEvents ButtonEx230 As ButtonEx
+    Public WithEvents ButtonEx231 As ButtonEx
+    Public WithEvents ButtonEx232 As ButtonEx
+    Public WithEvents ButtonEx233 As ButtonEx
+    Public WithEvents ButtonEx234 As ButtonEx
+    Public WithEvents ButtonEx244 As ButtonEx
+    Public WithEvents ButtonEx245 As ButtonEx
+    Public WithEvents ButtonEx246 As ButtonEx
+    Public WithEvents ButtonEx247 As ButtonEx
+    Public WithEvents ButtonEx248 As ButtonEx
+    Public WithEvents ButtonEx249 As ButtonEx
+    Public WithEvents ButtonEx250 As ButtonEx
+    Public WithEvents ButtonEx251 As ButtonEx
+    Public WithEvents ButtonEx252 As ButtonEx
+    Public WithEvents ButtonEx253 As ButtonEx
+End Class
