@@ -1,5 +1,7 @@
 Partial Public Class 設定画面フォーム
 	Inherits System.Windows.Forms.Form
+	'大文字ロック中は True
+	Dim sw_bigalpha As Boolean
 	''' <summary>
 	''' WithEvents is what lets handlers elsewhere in this partial class attach through a Handles
 	''' clause. Assigning a new control to one of these fields moves those handlers to it.
