@@ -598,4 +598,342 @@ Partial Public Class 設定画面フォーム
         Threading.Thread.Sleep(10)
     End Sub
 
+    Private Sub ButtonEx257_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx257.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H4D, 0, 0, 0)
+            win32api.keybd_event(&H4D, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H4D, 0, 0, 0)
+            win32api.keybd_event(&H4D, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx256_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx256.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H4E, 0, 0, 0)
+            win32api.keybd_event(&H4E, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H4E, 0, 0, 0)
+            win32api.keybd_event(&H4E, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx255_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx255.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H4F, 0, 0, 0)
+            win32api.keybd_event(&H4F, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H4F, 0, 0, 0)
+            win32api.keybd_event(&H4F, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx254_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx254.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H50, 0, 0, 0)
+            win32api.keybd_event(&H50, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H50, 0, 0, 0)
+            win32api.keybd_event(&H50, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx253_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx253.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H51, 0, 0, 0)
+            win32api.keybd_event(&H51, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H51, 0, 0, 0)
+            win32api.keybd_event(&H51, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx252_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx252.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H52, 0, 0, 0)
+            win32api.keybd_event(&H52, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H52, 0, 0, 0)
+            win32api.keybd_event(&H52, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx251_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx251.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H53, 0, 0, 0)
+            win32api.keybd_event(&H53, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H53, 0, 0, 0)
+            win32api.keybd_event(&H53, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx250_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx250.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H54, 0, 0, 0)
+            win32api.keybd_event(&H54, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H54, 0, 0, 0)
+            win32api.keybd_event(&H54, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx249_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx249.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H55, 0, 0, 0)
+            win32api.keybd_event(&H55, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H55, 0, 0, 0)
+            win32api.keybd_event(&H55, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx248_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx248.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H56, 0, 0, 0)
+            win32api.keybd_event(&H56, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H56, 0, 0, 0)
+            win32api.keybd_event(&H56, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx247_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx247.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H57, 0, 0, 0)
+            win32api.keybd_event(&H57, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H57, 0, 0, 0)
+            win32api.keybd_event(&H57, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx246_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx246.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H58, 0, 0, 0)
+            win32api.keybd_event(&H58, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H58, 0, 0, 0)
+            win32api.keybd_event(&H58, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx245_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx245.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H59, 0, 0, 0)
+            win32api.keybd_event(&H59, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H59, 0, 0, 0)
+            win32api.keybd_event(&H59, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx244_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx244.Click
+        If sw_bigalpha = False Then
+            win32api.keybd_event(&H5A, 0, 0, 0)
+            win32api.keybd_event(&H5A, 0, &H2S, 0)
+        ElseIf sw_bigalpha = True Then
+            win32api.keybd_event(&H10, 0, 0, 0)
+            win32api.keybd_event(&H5A, 0, 0, 0)
+            win32api.keybd_event(&H5A, 0, &H2S, 0)
+            win32api.keybd_event(&H10, 0, &H2S, 0)
+        End If
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx215_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx215.Click
+        win32api.keybd_event(&HBE, 0, 0, 0)
+        win32api.keybd_event(&HBE, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx216_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx216.Click
+        win32api.keybd_event(&HBA, 0, 0, 0)
+        win32api.keybd_event(&HBA, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx217_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx217.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&HE2, 0, 0, 0)
+        win32api.keybd_event(&HE2, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx219_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx219.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&HC0, 0, 0, 0)
+        win32api.keybd_event(&HC0, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx220_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx220.Click
+        win32api.keybd_event(&HBC, 0, 0, 0)
+        win32api.keybd_event(&HBC, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx221_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx221.Click
+        win32api.keybd_event(&HBB, 0, 0, 0)
+        win32api.keybd_event(&HBB, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx222_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx222.Click
+        win32api.keybd_event(&HDE, 0, 0, 0)
+        win32api.keybd_event(&HDE, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx223_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx223.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&HDC, 0, 0, 0)
+        win32api.keybd_event(&HDC, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx224_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx224.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&HDE, 0, 0, 0)
+        win32api.keybd_event(&HDE, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx225_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx225.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&HBF, 0, 0, 0)
+        win32api.keybd_event(&HBF, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx226_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx226.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H31, 0, 0, 0)
+        win32api.keybd_event(&H31, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx227_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx227.Click
+        win32api.keybd_event(&HDC, 0, 0, 0)
+        win32api.keybd_event(&HDC, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx228_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx228.Click
+        win32api.keybd_event(&HC0, 0, 0, 0)
+        win32api.keybd_event(&HC0, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx229_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx229.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H33, 0, 0, 0)
+        win32api.keybd_event(&H33, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx230_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx230.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H35, 0, 0, 0)
+        win32api.keybd_event(&H35, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx231_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx231.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H36, 0, 0, 0)
+        win32api.keybd_event(&H36, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx232_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx232.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H34, 0, 0, 0)
+        win32api.keybd_event(&H34, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx233_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx233.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H32, 0, 0, 0)
+        win32api.keybd_event(&H32, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx234_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx234.Click
+        win32api.keybd_event(&H10, 0, 0, 0)
+        win32api.keybd_event(&H37, 0, 0, 0)
+        win32api.keybd_event(&H37, 0, &H2S, 0)
+        win32api.keybd_event(&H10, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx9_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx9.Click
+        win32api.keybd_event(&H2E, 0, 0, 0)
+        win32api.keybd_event(&H2E, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub ButtonEx10_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx10.Click
+        win32api.keybd_event(&H8, 0, 0, 0)
+        win32api.keybd_event(&H8, 0, &H2S, 0)
+        Threading.Thread.Sleep(10)
+    End Sub
+
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            Panel1.BackColor = ColorDialog1.Color
+        End If
+    End Sub
+
 End Class

@@ -82,6 +82,12 @@ Partial Public Class メール送信画面フォーム
 
                 smtp = New SmtpClient(Server, ServerPort)
 
+                If smtp.Connect() = False Then
+                    MessageBox.Show("接続に失敗しました。")
+                    Return
+                End If
+                smtp.SendMail(writer2)
+                smtp.Close()
             ElseIf flg_smtpauth = True Then
                 If flg_smtpauth2 = 2 Then
                     smtp = New SmtpClient(Server, ServerPort, New AuthLogin(UserID, Pass))
@@ -184,11 +190,11 @@ Partial Public Class メール送信画面フォーム
 
                     ' クライアントからの配信方法を使用してメールサーバーに送信する
                     smtp.SendMail(writer2)
-                    send_date = DateTime.Now
                     '接続を閉じる
                     smtp.Close()
                 End If
             End If
+            send_date = DateTime.Now
 
             form4Instance.ProgressBar1.Value = 100
             form4Instance.Close()
