@@ -19,8 +19,9 @@ Public Module Harness
     Public YesNo As DialogResult = DialogResult.No
 
     Private WithEvents watcher As New System.Windows.Forms.Timer With {.Interval = 50}
-    Private ReadOnly inside As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly inside As New Dictionary(Of String, Action(Of Form))
     Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly shown As New List(Of Form)
     Private failure As Exception
 
     Public Function DataPath(ByVal name As String) As String
@@ -52,7 +53,7 @@ Public Module Harness
     ''' <summary>The lines of config.dat, decrypted by the program's own DecryptFile.</summary>
     Public Function ReadSettings() As String()
         設定画面フォーム.DecryptFile(DataPath("config.dat"), SettingsKey)
-        Dim lines() As String = File.ReadAllLines(DataPath("config.dat.txt"))
+        Dim lines() As String = File.ReadAllLines(DataPath("config.dat.txt"), System.Text.Encoding.GetEncoding("sjis"))
         File.Delete(DataPath("config.dat.txt"))
         Return lines
     End Function
@@ -113,21 +114,26 @@ Public Module Harness
 
     ''' <summary>Runs open, which shows a T modally, and runs act on that form while it is shown; then closes it.</summary>
     Public Sub Modal(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T))
+        Modal(GetType(T).FullName, open, Sub(f) act(CType(f, T)))
+    End Sub
+
+    ''' <summary>The same for a form known by its type's full name, such as a common dialog's.</summary>
+    Public Sub Modal(ByVal typeName As String, ByVal open As Action, ByVal act As Action(Of Form))
         Dim ran As Boolean = False
-        inside(GetType(T)) = Sub(f)
-                                 ran = True
-                                 act(CType(f, T))
-                             End Sub
+        inside(typeName) = Sub(f)
+                               ran = True
+                               act(f)
+                           End Sub
         failure = Nothing
         Try
             open()
         Finally
-            inside.Remove(GetType(T))
+            inside.Remove(typeName)
         End Try
         If failure IsNot Nothing Then
-            Throw New Exception("inside " & GetType(T).Name & ": " & failure.Message, failure)
+            Throw New Exception("inside " & typeName & ": " & failure.Message, failure)
         End If
-        Assert.IsTrue(ran, GetType(T).Name & " was not shown")
+        Assert.IsTrue(ran, typeName & " was not shown")
     End Sub
 
     Public Sub StartWatching()
@@ -137,32 +143,45 @@ Public Module Harness
         watcher.Start()
     End Sub
 
-    ''' <summary>Closes every form that a test left open.</summary>
+    ''' <summary>
+    ''' Disposes every form that the test showed, the last shown first: Mono's finalizer of an
+    ''' undisposed dialog whose owner is gone crashes the process.
+    ''' </summary>
     Public Sub StopWatching()
         watcher.Stop()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            f.Close()
+        shown.AddRange(Application.OpenForms.Cast(Of Form)().Except(shown).ToArray())
+        For Each f As Form In Enumerable.Reverse(shown).ToArray()
+            f.Dispose()
         Next
+        shown.Clear()
         Pump(50)
     End Sub
 
     Private Sub Watch(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Not shown.Contains(f) Then
+                shown.Add(f)
+            End If
             If f.GetType().Name = "MessageBoxForm" Then
                 If f.DialogResult = DialogResult.None AndAlso seen.Add(f) Then
                     Boxes.Add(Part(Of String)(f, "msgbox_text"))
                     Dim buttons As MessageBoxButtons = Part(Of MessageBoxButtons)(f, "msgbox_buttons")
                     f.DialogResult = If(buttons = MessageBoxButtons.YesNo, YesNo, DialogResult.OK)
                 End If
-            ElseIf inside.ContainsKey(f.GetType()) AndAlso f.Visible AndAlso seen.Add(f) Then
-                Try
-                    inside(f.GetType())(f)
-                Catch ex As Exception
-                    If failure Is Nothing Then
-                        failure = ex
-                    End If
-                End Try
-                If Not f.IsDisposed Then
+            ElseIf inside.ContainsKey(f.GetType().FullName) AndAlso f.Visible AndAlso seen.Add(f) Then
+                ' A timer does not tick again while its own tick runs: another one watches meanwhile.
+                Using nested As New System.Windows.Forms.Timer With {.Interval = 50}
+                    AddHandler nested.Tick, AddressOf Watch
+                    nested.Start()
+                    Try
+                        inside(f.GetType().FullName)(f)
+                    Catch ex As Exception
+                        If failure Is Nothing Then
+                            failure = ex
+                        End If
+                    End Try
+                End Using
+                If Not f.IsDisposed AndAlso f.DialogResult = DialogResult.None Then
                     f.Close()
                 End If
             End If

@@ -70,20 +70,19 @@ Namespace TKMP.Writer
 
     ''' <summary>A mail to send: its headers, its body and its envelope.</summary>
     Public Class MailWriter
-        Private ReadOnly message As New MimeMessage()
-
         Public Property FromAddress As String
         Public ReadOnly Property ToAddressList As New List(Of String)
         Public Property MainPart As IPart
 
         ''' <summary>The mail's headers; a value with other than ASCII text is encoded in UTF-8.</summary>
-        Public ReadOnly Property Headers As HeaderList
-            Get
-                Return message.Headers
-            End Get
-        End Property
+        Public ReadOnly Property Headers As New HeaderList()
 
+        ''' <summary>The mail: its Date and Message-Id, then these headers and the body.</summary>
         Friend Function ToMessage() As MimeMessage
+            Dim message As New MimeMessage()
+            For Each header As Header In Headers
+                message.Headers.Replace(header)
+            Next
             message.Body = MainPart.Entity
             Return message
         End Function
