@@ -31,7 +31,6 @@ Partial Class 設定画面フォーム
         Dim Label10 As System.Windows.Forms.Label
         Dim Label11 As System.Windows.Forms.Label
         Dim Label12 As System.Windows.Forms.Label
-        Dim Label13 As System.Windows.Forms.Label
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
@@ -118,7 +117,6 @@ Partial Class 設定画面フォーム
         Label10 = New System.Windows.Forms.Label()
         Label11 = New System.Windows.Forms.Label()
         Label12 = New System.Windows.Forms.Label()
-        Label13 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'Label1
@@ -241,23 +239,13 @@ Partial Class 設定画面フォーム
         Label12.TabIndex = 12
         Label12.Text = "送信の暗号化"
         '
-        'Label13
-        '
-        Label13.AutoSize = True
-        Label13.BackColor = System.Drawing.Color.Transparent
-        Label13.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Label13.Location = New System.Drawing.Point(700, 320)
-        Label13.Name = "label13"
-        Label13.TabIndex = 13
-        Label13.Text = "背景色"
-        '
         'TextBox8
         '
         Me.TextBox8.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TextBox8.Location = New System.Drawing.Point(200, 12)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(340, 27)
-        Me.TextBox8.TabIndex = 14
+        Me.TextBox8.TabIndex = 13
         '
         'TextBox7
         '
@@ -265,7 +253,7 @@ Partial Class 設定画面フォーム
         Me.TextBox7.Location = New System.Drawing.Point(200, 50)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(340, 27)
-        Me.TextBox7.TabIndex = 15
+        Me.TextBox7.TabIndex = 14
         '
         'TextBox6
         '
@@ -273,7 +261,7 @@ Partial Class 設定画面フォーム
         Me.TextBox6.Location = New System.Drawing.Point(200, 88)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(340, 27)
-        Me.TextBox6.TabIndex = 16
+        Me.TextBox6.TabIndex = 15
         '
         'TextBox1
         '
@@ -281,7 +269,7 @@ Partial Class 設定画面フォーム
         Me.TextBox1.Location = New System.Drawing.Point(620, 88)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(70, 27)
-        Me.TextBox1.TabIndex = 17
+        Me.TextBox1.TabIndex = 16
         '
         'TextBox5
         '
@@ -289,7 +277,7 @@ Partial Class 設定画面フォーム
         Me.TextBox5.Location = New System.Drawing.Point(200, 126)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(340, 27)
-        Me.TextBox5.TabIndex = 18
+        Me.TextBox5.TabIndex = 17
         '
         'TextBox2
         '
@@ -297,7 +285,7 @@ Partial Class 設定画面フォーム
         Me.TextBox2.Location = New System.Drawing.Point(620, 126)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(70, 27)
-        Me.TextBox2.TabIndex = 19
+        Me.TextBox2.TabIndex = 18
         '
         'TextBox10
         '
@@ -305,7 +293,7 @@ Partial Class 設定画面フォーム
         Me.TextBox10.Location = New System.Drawing.Point(200, 164)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(340, 27)
-        Me.TextBox10.TabIndex = 20
+        Me.TextBox10.TabIndex = 19
         '
         'TextBox9
         '
@@ -314,7 +302,7 @@ Partial Class 設定画面フォーム
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TextBox9.Size = New System.Drawing.Size(250, 27)
-        Me.TextBox9.TabIndex = 21
+        Me.TextBox9.TabIndex = 20
         '
         'TextBox3
         '
@@ -322,7 +310,7 @@ Partial Class 設定画面フォーム
         Me.TextBox3.Location = New System.Drawing.Point(200, 278)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(340, 27)
-        Me.TextBox3.TabIndex = 22
+        Me.TextBox3.TabIndex = 21
         '
         'TextBox4
         '
@@ -331,7 +319,7 @@ Partial Class 設定画面フォーム
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TextBox4.Size = New System.Drawing.Size(250, 27)
-        Me.TextBox4.TabIndex = 23
+        Me.TextBox4.TabIndex = 22
         '
         'CheckBox1
         '
@@ -340,7 +328,7 @@ Partial Class 設定画面フォーム
         Me.CheckBox1.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.CheckBox1.Location = New System.Drawing.Point(12, 240)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.TabIndex = 24
+        Me.CheckBox1.TabIndex = 23
         Me.CheckBox1.Text = "SMTP認証を使う"
         Me.CheckBox1.UseVisualStyleBackColor = False
         '
@@ -349,9 +337,9 @@ Partial Class 設定画面フォーム
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.BackColor = System.Drawing.Color.Transparent
         Me.CheckBox2.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.CheckBox2.Location = New System.Drawing.Point(700, 240)
+        Me.CheckBox2.Location = New System.Drawing.Point(560, 280)
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.TabIndex = 25
+        Me.CheckBox2.TabIndex = 24
         Me.CheckBox2.Text = "受信したメールをサーバーから削除する"
         Me.CheckBox2.UseVisualStyleBackColor = False
         '
@@ -362,7 +350,7 @@ Partial Class 設定画面フォーム
         Me.RadioButton1.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.RadioButton1.Location = New System.Drawing.Point(200, 240)
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.TabIndex = 26
+        Me.RadioButton1.TabIndex = 25
         Me.RadioButton1.Text = "CRAM-MD5"
         Me.RadioButton1.UseVisualStyleBackColor = False
         '
@@ -371,9 +359,9 @@ Partial Class 設定画面フォーム
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.BackColor = System.Drawing.Color.Transparent
         Me.RadioButton2.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.RadioButton2.Location = New System.Drawing.Point(330, 240)
+        Me.RadioButton2.Location = New System.Drawing.Point(345, 240)
         Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.TabIndex = 27
+        Me.RadioButton2.TabIndex = 26
         Me.RadioButton2.Text = "LOGIN"
         Me.RadioButton2.UseVisualStyleBackColor = False
         '
@@ -382,9 +370,9 @@ Partial Class 設定画面フォーム
         Me.RadioButton3.AutoSize = True
         Me.RadioButton3.BackColor = System.Drawing.Color.Transparent
         Me.RadioButton3.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.RadioButton3.Location = New System.Drawing.Point(430, 240)
+        Me.RadioButton3.Location = New System.Drawing.Point(455, 240)
         Me.RadioButton3.Name = "RadioButton3"
-        Me.RadioButton3.TabIndex = 28
+        Me.RadioButton3.TabIndex = 27
         Me.RadioButton3.Text = "PLAIN"
         Me.RadioButton3.UseVisualStyleBackColor = False
         '
@@ -394,9 +382,9 @@ Partial Class 設定画面フォーム
         Me.RadioButton4.BackColor = System.Drawing.Color.Transparent
         Me.RadioButton4.Checked = True
         Me.RadioButton4.Font = New System.Drawing.Font("HG教科書体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.RadioButton4.Location = New System.Drawing.Point(530, 240)
+        Me.RadioButton4.Location = New System.Drawing.Point(560, 240)
         Me.RadioButton4.Name = "RadioButton4"
-        Me.RadioButton4.TabIndex = 29
+        Me.RadioButton4.TabIndex = 28
         Me.RadioButton4.TabStop = True
         Me.RadioButton4.Text = "AUTO"
         Me.RadioButton4.UseVisualStyleBackColor = False
@@ -410,7 +398,7 @@ Partial Class 設定画面フォーム
         Me.ComboBox1.Location = New System.Drawing.Point(700, 46)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 28)
-        Me.ComboBox1.TabIndex = 30
+        Me.ComboBox1.TabIndex = 29
         '
         'ComboBox2
         '
@@ -421,7 +409,7 @@ Partial Class 設定画面フォーム
         Me.ComboBox2.Location = New System.Drawing.Point(700, 122)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 28)
-        Me.ComboBox2.TabIndex = 31
+        Me.ComboBox2.TabIndex = 30
         '
         'Button4
         '
@@ -429,7 +417,7 @@ Partial Class 設定画面フォーム
         Me.Button4.Location = New System.Drawing.Point(460, 200)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(70, 31)
-        Me.Button4.TabIndex = 32
+        Me.Button4.TabIndex = 31
         Me.Button4.Text = "表示"
         Me.Button4.UseVisualStyleBackColor = True
         '
@@ -439,7 +427,7 @@ Partial Class 設定画面フォーム
         Me.Button1.Location = New System.Drawing.Point(460, 314)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(70, 31)
-        Me.Button1.TabIndex = 33
+        Me.Button1.TabIndex = 32
         Me.Button1.Text = "表示"
         Me.Button1.UseVisualStyleBackColor = True
         '
@@ -448,30 +436,30 @@ Partial Class 設定画面フォーム
         Me.Button2.BackColor = System.Drawing.Color.Red
         Me.Button2.Font = New System.Drawing.Font("HG教科書体", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(860, 560)
+        Me.Button2.Location = New System.Drawing.Point(830, 560)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(120, 50)
-        Me.Button2.TabIndex = 34
+        Me.Button2.Size = New System.Drawing.Size(150, 50)
+        Me.Button2.TabIndex = 33
         Me.Button2.Text = "保存"
         Me.Button2.UseVisualStyleBackColor = False
         '
         'Button3
         '
         Me.Button3.Font = New System.Drawing.Font("HG教科書体", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button3.Location = New System.Drawing.Point(860, 500)
+        Me.Button3.Location = New System.Drawing.Point(830, 500)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(120, 50)
-        Me.Button3.TabIndex = 35
+        Me.Button3.Size = New System.Drawing.Size(150, 50)
+        Me.Button3.TabIndex = 34
         Me.Button3.Text = "キャンセル"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button5
         '
         Me.Button5.Font = New System.Drawing.Font("HG教科書体", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button5.Location = New System.Drawing.Point(700, 350)
+        Me.Button5.Location = New System.Drawing.Point(700, 190)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(120, 40)
-        Me.Button5.TabIndex = 36
+        Me.Button5.TabIndex = 35
         Me.Button5.Text = "色を選ぶ"
         Me.Button5.UseVisualStyleBackColor = True
         '
@@ -481,10 +469,10 @@ Partial Class 設定画面フォーム
         Me.Button198.Enabled = False
         Me.Button198.Font = New System.Drawing.Font("HG教科書体", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Button198.ForeColor = System.Drawing.Color.White
-        Me.Button198.Location = New System.Drawing.Point(860, 440)
+        Me.Button198.Location = New System.Drawing.Point(830, 440)
         Me.Button198.Name = "Button198"
-        Me.Button198.Size = New System.Drawing.Size(120, 50)
-        Me.Button198.TabIndex = 37
+        Me.Button198.Size = New System.Drawing.Size(150, 50)
+        Me.Button198.TabIndex = 36
         Me.Button198.Text = "ヘルプ"
         Me.Button198.UseVisualStyleBackColor = False
         '
@@ -492,10 +480,10 @@ Partial Class 設定画面フォーム
         '
         Me.Panel1.BackColor = System.Drawing.Color.White
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Location = New System.Drawing.Point(830, 350)
+        Me.Panel1.Location = New System.Drawing.Point(830, 190)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(40, 40)
-        Me.Panel1.TabIndex = 38
+        Me.Panel1.TabIndex = 37
         '
         'ButtonEx9
         '
@@ -503,7 +491,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx9.Location = New System.Drawing.Point(300, 640)
         Me.ButtonEx9.Name = "ButtonEx9"
         Me.ButtonEx9.Size = New System.Drawing.Size(119, 43)
-        Me.ButtonEx9.TabIndex = 39
+        Me.ButtonEx9.TabIndex = 38
         Me.ButtonEx9.TabStop = False
         Me.ButtonEx9.Text = "削除"
         Me.ButtonEx9.UseVisualStyleBackColor = True
@@ -514,7 +502,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx10.Location = New System.Drawing.Point(430, 640)
         Me.ButtonEx10.Name = "ButtonEx10"
         Me.ButtonEx10.Size = New System.Drawing.Size(115, 43)
-        Me.ButtonEx10.TabIndex = 40
+        Me.ButtonEx10.TabIndex = 39
         Me.ButtonEx10.TabStop = False
         Me.ButtonEx10.Text = "後退"
         Me.ButtonEx10.UseVisualStyleBackColor = True
@@ -526,7 +514,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx235.Location = New System.Drawing.Point(560, 640)
         Me.ButtonEx235.Name = "ButtonEx235"
         Me.ButtonEx235.Size = New System.Drawing.Size(99, 43)
-        Me.ButtonEx235.TabIndex = 41
+        Me.ButtonEx235.TabIndex = 40
         Me.ButtonEx235.TabStop = False
         Me.ButtonEx235.Text = "大文字"
         Me.ButtonEx235.UseVisualStyleBackColor = True
@@ -537,7 +525,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx215.Location = New System.Drawing.Point(546, 526)
         Me.ButtonEx215.Name = "ButtonEx215"
         Me.ButtonEx215.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx215.TabIndex = 42
+        Me.ButtonEx215.TabIndex = 41
         Me.ButtonEx215.UseVisualStyleBackColor = True
         Me.ButtonEx215.TabStop = False
         '
@@ -547,7 +535,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx216.Location = New System.Drawing.Point(546, 474)
         Me.ButtonEx216.Name = "ButtonEx216"
         Me.ButtonEx216.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx216.TabIndex = 43
+        Me.ButtonEx216.TabIndex = 42
         Me.ButtonEx216.UseVisualStyleBackColor = True
         Me.ButtonEx216.TabStop = False
         '
@@ -558,7 +546,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx217.Location = New System.Drawing.Point(546, 579)
         Me.ButtonEx217.Name = "ButtonEx217"
         Me.ButtonEx217.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx217.TabIndex = 44
+        Me.ButtonEx217.TabIndex = 43
         Me.ButtonEx217.UseVisualStyleBackColor = True
         Me.ButtonEx217.TabStop = False
         '
@@ -568,7 +556,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx219.Location = New System.Drawing.Point(546, 368)
         Me.ButtonEx219.Name = "ButtonEx219"
         Me.ButtonEx219.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx219.TabIndex = 45
+        Me.ButtonEx219.TabIndex = 44
         Me.ButtonEx219.UseVisualStyleBackColor = True
         Me.ButtonEx219.TabStop = False
         '
@@ -578,7 +566,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx220.Location = New System.Drawing.Point(493, 527)
         Me.ButtonEx220.Name = "ButtonEx220"
         Me.ButtonEx220.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx220.TabIndex = 46
+        Me.ButtonEx220.TabIndex = 45
         Me.ButtonEx220.UseVisualStyleBackColor = True
         Me.ButtonEx220.TabStop = False
         '
@@ -588,7 +576,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx221.Location = New System.Drawing.Point(493, 474)
         Me.ButtonEx221.Name = "ButtonEx221"
         Me.ButtonEx221.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx221.TabIndex = 47
+        Me.ButtonEx221.TabIndex = 46
         Me.ButtonEx221.UseVisualStyleBackColor = True
         Me.ButtonEx221.TabStop = False
         '
@@ -599,7 +587,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx222.Location = New System.Drawing.Point(546, 421)
         Me.ButtonEx222.Name = "ButtonEx222"
         Me.ButtonEx222.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx222.TabIndex = 48
+        Me.ButtonEx222.TabIndex = 47
         Me.ButtonEx222.UseVisualStyleBackColor = True
         Me.ButtonEx222.TabStop = False
         '
@@ -609,7 +597,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx223.Location = New System.Drawing.Point(493, 421)
         Me.ButtonEx223.Name = "ButtonEx223"
         Me.ButtonEx223.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx223.TabIndex = 49
+        Me.ButtonEx223.TabIndex = 48
         Me.ButtonEx223.UseVisualStyleBackColor = True
         Me.ButtonEx223.TabStop = False
         '
@@ -619,7 +607,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx224.Location = New System.Drawing.Point(493, 368)
         Me.ButtonEx224.Name = "ButtonEx224"
         Me.ButtonEx224.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx224.TabIndex = 50
+        Me.ButtonEx224.TabIndex = 49
         Me.ButtonEx224.UseVisualStyleBackColor = True
         Me.ButtonEx224.TabStop = False
         '
@@ -629,7 +617,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx225.Location = New System.Drawing.Point(440, 579)
         Me.ButtonEx225.Name = "ButtonEx225"
         Me.ButtonEx225.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx225.TabIndex = 51
+        Me.ButtonEx225.TabIndex = 50
         Me.ButtonEx225.UseVisualStyleBackColor = True
         Me.ButtonEx225.TabStop = False
         '
@@ -639,7 +627,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx226.Location = New System.Drawing.Point(440, 526)
         Me.ButtonEx226.Name = "ButtonEx226"
         Me.ButtonEx226.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx226.TabIndex = 52
+        Me.ButtonEx226.TabIndex = 51
         Me.ButtonEx226.UseVisualStyleBackColor = True
         Me.ButtonEx226.TabStop = False
         '
@@ -649,7 +637,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx227.Location = New System.Drawing.Point(440, 474)
         Me.ButtonEx227.Name = "ButtonEx227"
         Me.ButtonEx227.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx227.TabIndex = 53
+        Me.ButtonEx227.TabIndex = 52
         Me.ButtonEx227.UseVisualStyleBackColor = True
         Me.ButtonEx227.TabStop = False
         '
@@ -659,7 +647,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx228.Location = New System.Drawing.Point(440, 421)
         Me.ButtonEx228.Name = "ButtonEx228"
         Me.ButtonEx228.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx228.TabIndex = 54
+        Me.ButtonEx228.TabIndex = 53
         Me.ButtonEx228.UseVisualStyleBackColor = True
         Me.ButtonEx228.TabStop = False
         '
@@ -669,7 +657,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx229.Location = New System.Drawing.Point(440, 368)
         Me.ButtonEx229.Name = "ButtonEx229"
         Me.ButtonEx229.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx229.TabIndex = 55
+        Me.ButtonEx229.TabIndex = 54
         Me.ButtonEx229.UseVisualStyleBackColor = True
         Me.ButtonEx229.TabStop = False
         '
@@ -679,7 +667,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx230.Location = New System.Drawing.Point(387, 579)
         Me.ButtonEx230.Name = "ButtonEx230"
         Me.ButtonEx230.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx230.TabIndex = 56
+        Me.ButtonEx230.TabIndex = 55
         Me.ButtonEx230.UseVisualStyleBackColor = True
         Me.ButtonEx230.TabStop = False
         '
@@ -689,7 +677,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx231.Location = New System.Drawing.Point(387, 526)
         Me.ButtonEx231.Name = "ButtonEx231"
         Me.ButtonEx231.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx231.TabIndex = 57
+        Me.ButtonEx231.TabIndex = 56
         Me.ButtonEx231.UseVisualStyleBackColor = True
         Me.ButtonEx231.TabStop = False
         '
@@ -699,7 +687,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx232.Location = New System.Drawing.Point(387, 474)
         Me.ButtonEx232.Name = "ButtonEx232"
         Me.ButtonEx232.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx232.TabIndex = 58
+        Me.ButtonEx232.TabIndex = 57
         Me.ButtonEx232.UseVisualStyleBackColor = True
         Me.ButtonEx232.TabStop = False
         '
@@ -709,7 +697,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx233.Location = New System.Drawing.Point(387, 421)
         Me.ButtonEx233.Name = "ButtonEx233"
         Me.ButtonEx233.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx233.TabIndex = 59
+        Me.ButtonEx233.TabIndex = 58
         Me.ButtonEx233.UseVisualStyleBackColor = True
         Me.ButtonEx233.TabStop = False
         '
@@ -719,7 +707,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx234.Location = New System.Drawing.Point(387, 368)
         Me.ButtonEx234.Name = "ButtonEx234"
         Me.ButtonEx234.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx234.TabIndex = 60
+        Me.ButtonEx234.TabIndex = 59
         Me.ButtonEx234.UseVisualStyleBackColor = True
         Me.ButtonEx234.TabStop = False
         '
@@ -729,7 +717,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx244.Location = New System.Drawing.Point(281, 368)
         Me.ButtonEx244.Name = "ButtonEx244"
         Me.ButtonEx244.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx244.TabIndex = 61
+        Me.ButtonEx244.TabIndex = 60
         Me.ButtonEx244.UseVisualStyleBackColor = True
         Me.ButtonEx244.TabStop = False
         '
@@ -739,7 +727,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx245.Location = New System.Drawing.Point(228, 579)
         Me.ButtonEx245.Name = "ButtonEx245"
         Me.ButtonEx245.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx245.TabIndex = 62
+        Me.ButtonEx245.TabIndex = 61
         Me.ButtonEx245.UseVisualStyleBackColor = True
         Me.ButtonEx245.TabStop = False
         '
@@ -749,7 +737,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx246.Location = New System.Drawing.Point(228, 526)
         Me.ButtonEx246.Name = "ButtonEx246"
         Me.ButtonEx246.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx246.TabIndex = 63
+        Me.ButtonEx246.TabIndex = 62
         Me.ButtonEx246.UseVisualStyleBackColor = True
         Me.ButtonEx246.TabStop = False
         '
@@ -759,7 +747,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx247.Location = New System.Drawing.Point(228, 474)
         Me.ButtonEx247.Name = "ButtonEx247"
         Me.ButtonEx247.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx247.TabIndex = 64
+        Me.ButtonEx247.TabIndex = 63
         Me.ButtonEx247.UseVisualStyleBackColor = True
         Me.ButtonEx247.TabStop = False
         '
@@ -769,7 +757,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx248.Location = New System.Drawing.Point(228, 421)
         Me.ButtonEx248.Name = "ButtonEx248"
         Me.ButtonEx248.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx248.TabIndex = 65
+        Me.ButtonEx248.TabIndex = 64
         Me.ButtonEx248.UseVisualStyleBackColor = True
         Me.ButtonEx248.TabStop = False
         '
@@ -779,7 +767,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx249.Location = New System.Drawing.Point(228, 368)
         Me.ButtonEx249.Name = "ButtonEx249"
         Me.ButtonEx249.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx249.TabIndex = 66
+        Me.ButtonEx249.TabIndex = 65
         Me.ButtonEx249.UseVisualStyleBackColor = True
         Me.ButtonEx249.TabStop = False
         '
@@ -789,7 +777,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx250.Location = New System.Drawing.Point(175, 579)
         Me.ButtonEx250.Name = "ButtonEx250"
         Me.ButtonEx250.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx250.TabIndex = 67
+        Me.ButtonEx250.TabIndex = 66
         Me.ButtonEx250.UseVisualStyleBackColor = True
         Me.ButtonEx250.TabStop = False
         '
@@ -799,7 +787,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx251.Location = New System.Drawing.Point(175, 526)
         Me.ButtonEx251.Name = "ButtonEx251"
         Me.ButtonEx251.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx251.TabIndex = 68
+        Me.ButtonEx251.TabIndex = 67
         Me.ButtonEx251.UseVisualStyleBackColor = True
         Me.ButtonEx251.TabStop = False
         '
@@ -809,7 +797,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx252.Location = New System.Drawing.Point(175, 474)
         Me.ButtonEx252.Name = "ButtonEx252"
         Me.ButtonEx252.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx252.TabIndex = 69
+        Me.ButtonEx252.TabIndex = 68
         Me.ButtonEx252.UseVisualStyleBackColor = True
         Me.ButtonEx252.TabStop = False
         '
@@ -819,7 +807,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx253.Location = New System.Drawing.Point(175, 421)
         Me.ButtonEx253.Name = "ButtonEx253"
         Me.ButtonEx253.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx253.TabIndex = 70
+        Me.ButtonEx253.TabIndex = 69
         Me.ButtonEx253.UseVisualStyleBackColor = True
         Me.ButtonEx253.TabStop = False
         '
@@ -829,7 +817,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx254.Location = New System.Drawing.Point(175, 368)
         Me.ButtonEx254.Name = "ButtonEx254"
         Me.ButtonEx254.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx254.TabIndex = 71
+        Me.ButtonEx254.TabIndex = 70
         Me.ButtonEx254.UseVisualStyleBackColor = True
         Me.ButtonEx254.TabStop = False
         '
@@ -839,7 +827,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx255.Location = New System.Drawing.Point(122, 579)
         Me.ButtonEx255.Name = "ButtonEx255"
         Me.ButtonEx255.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx255.TabIndex = 72
+        Me.ButtonEx255.TabIndex = 71
         Me.ButtonEx255.UseVisualStyleBackColor = True
         Me.ButtonEx255.TabStop = False
         '
@@ -849,7 +837,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx256.Location = New System.Drawing.Point(122, 526)
         Me.ButtonEx256.Name = "ButtonEx256"
         Me.ButtonEx256.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx256.TabIndex = 73
+        Me.ButtonEx256.TabIndex = 72
         Me.ButtonEx256.UseVisualStyleBackColor = True
         Me.ButtonEx256.TabStop = False
         '
@@ -859,7 +847,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx257.Location = New System.Drawing.Point(122, 474)
         Me.ButtonEx257.Name = "ButtonEx257"
         Me.ButtonEx257.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx257.TabIndex = 74
+        Me.ButtonEx257.TabIndex = 73
         Me.ButtonEx257.UseVisualStyleBackColor = True
         Me.ButtonEx257.TabStop = False
         '
@@ -869,7 +857,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx258.Location = New System.Drawing.Point(122, 421)
         Me.ButtonEx258.Name = "ButtonEx258"
         Me.ButtonEx258.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx258.TabIndex = 75
+        Me.ButtonEx258.TabIndex = 74
         Me.ButtonEx258.UseVisualStyleBackColor = True
         Me.ButtonEx258.TabStop = False
         '
@@ -879,7 +867,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx259.Location = New System.Drawing.Point(122, 368)
         Me.ButtonEx259.Name = "ButtonEx259"
         Me.ButtonEx259.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx259.TabIndex = 76
+        Me.ButtonEx259.TabIndex = 75
         Me.ButtonEx259.UseVisualStyleBackColor = True
         Me.ButtonEx259.TabStop = False
         '
@@ -889,7 +877,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx260.Location = New System.Drawing.Point(69, 579)
         Me.ButtonEx260.Name = "ButtonEx260"
         Me.ButtonEx260.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx260.TabIndex = 77
+        Me.ButtonEx260.TabIndex = 76
         Me.ButtonEx260.UseVisualStyleBackColor = True
         Me.ButtonEx260.TabStop = False
         '
@@ -899,7 +887,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx261.Location = New System.Drawing.Point(69, 526)
         Me.ButtonEx261.Name = "ButtonEx261"
         Me.ButtonEx261.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx261.TabIndex = 78
+        Me.ButtonEx261.TabIndex = 77
         Me.ButtonEx261.UseVisualStyleBackColor = True
         Me.ButtonEx261.TabStop = False
         '
@@ -909,7 +897,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx262.Location = New System.Drawing.Point(69, 474)
         Me.ButtonEx262.Name = "ButtonEx262"
         Me.ButtonEx262.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx262.TabIndex = 79
+        Me.ButtonEx262.TabIndex = 78
         Me.ButtonEx262.UseVisualStyleBackColor = True
         Me.ButtonEx262.TabStop = False
         '
@@ -919,7 +907,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx263.Location = New System.Drawing.Point(69, 421)
         Me.ButtonEx263.Name = "ButtonEx263"
         Me.ButtonEx263.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx263.TabIndex = 80
+        Me.ButtonEx263.TabIndex = 79
         Me.ButtonEx263.UseVisualStyleBackColor = True
         Me.ButtonEx263.TabStop = False
         '
@@ -929,7 +917,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx264.Location = New System.Drawing.Point(69, 368)
         Me.ButtonEx264.Name = "ButtonEx264"
         Me.ButtonEx264.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx264.TabIndex = 81
+        Me.ButtonEx264.TabIndex = 80
         Me.ButtonEx264.UseVisualStyleBackColor = True
         Me.ButtonEx264.TabStop = False
         '
@@ -939,7 +927,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx265.Location = New System.Drawing.Point(16, 579)
         Me.ButtonEx265.Name = "ButtonEx265"
         Me.ButtonEx265.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx265.TabIndex = 82
+        Me.ButtonEx265.TabIndex = 81
         Me.ButtonEx265.UseVisualStyleBackColor = True
         Me.ButtonEx265.TabStop = False
         '
@@ -949,7 +937,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx266.Location = New System.Drawing.Point(16, 526)
         Me.ButtonEx266.Name = "ButtonEx266"
         Me.ButtonEx266.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx266.TabIndex = 83
+        Me.ButtonEx266.TabIndex = 82
         Me.ButtonEx266.UseVisualStyleBackColor = True
         Me.ButtonEx266.TabStop = False
         '
@@ -959,7 +947,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx267.Location = New System.Drawing.Point(16, 474)
         Me.ButtonEx267.Name = "ButtonEx267"
         Me.ButtonEx267.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx267.TabIndex = 84
+        Me.ButtonEx267.TabIndex = 83
         Me.ButtonEx267.UseVisualStyleBackColor = True
         Me.ButtonEx267.TabStop = False
         '
@@ -969,7 +957,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx268.Location = New System.Drawing.Point(16, 421)
         Me.ButtonEx268.Name = "ButtonEx268"
         Me.ButtonEx268.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx268.TabIndex = 85
+        Me.ButtonEx268.TabIndex = 84
         Me.ButtonEx268.UseVisualStyleBackColor = True
         Me.ButtonEx268.TabStop = False
         '
@@ -979,7 +967,7 @@ Partial Class 設定画面フォーム
         Me.ButtonEx269.Location = New System.Drawing.Point(16, 368)
         Me.ButtonEx269.Name = "ButtonEx269"
         Me.ButtonEx269.Size = New System.Drawing.Size(54, 54)
-        Me.ButtonEx269.TabIndex = 86
+        Me.ButtonEx269.TabIndex = 85
         Me.ButtonEx269.UseVisualStyleBackColor = True
         Me.ButtonEx269.TabStop = False
         '
@@ -1062,7 +1050,6 @@ Partial Class 設定画面フォーム
         Me.Controls.Add(Me.TextBox6)
         Me.Controls.Add(Me.TextBox7)
         Me.Controls.Add(Me.TextBox8)
-        Me.Controls.Add(Label13)
         Me.Controls.Add(Label12)
         Me.Controls.Add(Label11)
         Me.Controls.Add(Label10)
