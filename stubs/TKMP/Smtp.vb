@@ -24,13 +24,6 @@ Namespace TKMP.Net
         Inherits EventArgs
 
         Public Property Cancel As Boolean = True
-        Public ReadOnly Property Certificate As X509Certificate
-        Public ReadOnly Property Errors As SslPolicyErrors
-
-        Public Sub New(ByVal certificate As X509Certificate, ByVal errors As SslPolicyErrors)
-            Me.Certificate = certificate
-            Me.Errors = errors
-        End Sub
     End Class
 
     ''' <summary>SMTP authentication with a user and password, by one mechanism.</summary>
@@ -121,7 +114,7 @@ Namespace TKMP.Net
             If errors = SslPolicyErrors.None Then
                 Return True
             End If
-            Dim args As New CertificateValidationArgs(certificate, errors)
+            Dim args As New CertificateValidationArgs()
             RaiseEvent CertificateValidation(Me, args)
             Return Not args.Cancel
         End Function
