@@ -1,6 +1,7 @@
 ' Stand-in for the TKMP mail library (TKMP.Net, sending side): the members that rennenex calls,
 ' doing their work through MailKit's SmtpClient.
 Imports System.Linq
+Imports System.Net
 Imports System.Net.Security
 Imports System.Security.Cryptography.X509Certificates
 Imports MailKit.Security
@@ -28,26 +29,29 @@ Namespace TKMP.Net
 
     ''' <summary>SMTP authentication with a user and password, by one mechanism.</summary>
     Public MustInherit Class SmtpLogon
-        Protected ReadOnly UserName As String
-        Protected ReadOnly Password As String
+        Private ReadOnly credentials As NetworkCredential
+        Private ReadOnly mechanism As Func(Of NetworkCredential, SaslMechanism)
 
-        Protected Sub New(ByVal userName As String, ByVal password As String)
-            Me.UserName = userName
-            Me.Password = password
+        Protected Sub New(ByVal userName As String, ByVal password As String, ByVal mechanism As Func(Of NetworkCredential, SaslMechanism))
+            credentials = New NetworkCredential(userName, password)
+            Me.mechanism = mechanism
         End Sub
 
-        Friend MustOverride Sub Authenticate(ByVal client As MailKit.Net.Smtp.SmtpClient)
+        ''' <summary>By the mechanism; where there is none, by the best that the server offers.</summary>
+        Friend Sub Authenticate(ByVal client As MailKit.Net.Smtp.SmtpClient)
+            If mechanism Is Nothing Then
+                client.Authenticate(credentials)
+            Else
+                client.Authenticate(mechanism(credentials))
+            End If
+        End Sub
     End Class
 
     Public Class AuthLogin
         Inherits SmtpLogon
 
         Public Sub New(ByVal userName As String, ByVal password As String)
-            MyBase.New(userName, password)
-        End Sub
-
-        Friend Overrides Sub Authenticate(ByVal client As MailKit.Net.Smtp.SmtpClient)
-            client.Authenticate(New SaslMechanismLogin(UserName, Password))
+            MyBase.New(userName, password, Function(c) New SaslMechanismLogin(c))
         End Sub
     End Class
 
@@ -55,11 +59,7 @@ Namespace TKMP.Net
         Inherits SmtpLogon
 
         Public Sub New(ByVal userName As String, ByVal password As String)
-            MyBase.New(userName, password)
-        End Sub
-
-        Friend Overrides Sub Authenticate(ByVal client As MailKit.Net.Smtp.SmtpClient)
-            client.Authenticate(New SaslMechanismCramMd5(UserName, Password))
+            MyBase.New(userName, password, Function(c) New SaslMechanismCramMd5(c))
         End Sub
     End Class
 
@@ -67,24 +67,15 @@ Namespace TKMP.Net
         Inherits SmtpLogon
 
         Public Sub New(ByVal userName As String, ByVal password As String)
-            MyBase.New(userName, password)
-        End Sub
-
-        Friend Overrides Sub Authenticate(ByVal client As MailKit.Net.Smtp.SmtpClient)
-            client.Authenticate(New SaslMechanismPlain(UserName, Password))
+            MyBase.New(userName, password, Function(c) New SaslMechanismPlain(c))
         End Sub
     End Class
 
-    ''' <summary>The best of the mechanisms that the server offers.</summary>
     Public Class AuthAuto
         Inherits SmtpLogon
 
         Public Sub New(ByVal userName As String, ByVal password As String)
-            MyBase.New(userName, password)
-        End Sub
-
-        Friend Overrides Sub Authenticate(ByVal client As MailKit.Net.Smtp.SmtpClient)
-            client.Authenticate(UserName, Password)
+            MyBase.New(userName, password, Nothing)
         End Sub
     End Class
 
