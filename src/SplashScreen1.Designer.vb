@@ -19,20 +19,8 @@ Partial Class SplashScreen1
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ApplicationTitle = New System.Windows.Forms.Label()
         Me.Version = New System.Windows.Forms.Label()
         Me.SuspendLayout()
-        '
-        'ApplicationTitle
-        '
-        Me.ApplicationTitle.BackColor = System.Drawing.Color.Transparent
-        Me.ApplicationTitle.Font = New System.Drawing.Font("HG教科書体", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ApplicationTitle.Location = New System.Drawing.Point(12, 40)
-        Me.ApplicationTitle.Name = "ApplicationTitle"
-        Me.ApplicationTitle.Size = New System.Drawing.Size(472, 60)
-        Me.ApplicationTitle.TabIndex = 0
-        Me.ApplicationTitle.Text = "マウスｄｅメール"
-        Me.ApplicationTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Version
         '
@@ -53,7 +41,6 @@ Partial Class SplashScreen1
         Me.ClientSize = New System.Drawing.Size(496, 200)
         Me.ControlBox = False
         Me.Controls.Add(Me.Version)
-        Me.Controls.Add(Me.ApplicationTitle)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -63,7 +50,6 @@ Partial Class SplashScreen1
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents ApplicationTitle As System.Windows.Forms.Label
     Friend WithEvents Version As System.Windows.Forms.Label
 
 End Class

@@ -1069,7 +1069,7 @@ Partial Class 設定画面フォーム
         Me.MinimizeBox = False
         Me.Name = "設定画面フォーム"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "マウスｄｅメール　設定画面"
+        Me.Text = "設定画面"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
