@@ -191,6 +191,7 @@ Public Class 基本画面フォーム
         Dim mailmake As New メール送信画面フォーム(Me)
         mailmake.textToAddress.Focus()
         mailmake.ShowDialog()
+        mailmake.Dispose()
     End Sub
 
     Private Sub MailData_DataReceive(ByVal sender As Object, ByVal e As DataReceiveArgs)
@@ -256,6 +257,7 @@ Public Class 基本画面フォーム
             mailmake.Text = "マウスｄｅメール　メールの返信作成画面"
             mailmake.textToAddress.Text = listView1.Items(reply_selectindex).SubItems(1).Text
             mailmake.ShowDialog()
+            mailmake.Dispose()
 
         Else
             MessageBox.Show("メールが選択されていません。" & vbCrLf & "受信済みメールからメールを選択してください。")
@@ -445,6 +447,7 @@ Public Class 基本画面フォーム
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim config_screen As New 設定画面フォーム
         config_screen.ShowDialog()
+        config_screen.Dispose()
     End Sub
 
     '----------------------------------------------------------------------------------------------------------------------------------

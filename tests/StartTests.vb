@@ -50,4 +50,29 @@ Public Class StartTests
         Assert.IsTrue(StartMain().Visible, "count 7")
     End Sub
 
+    <Test()>
+    Public Sub ScreensOpenedFromTheMainScreenAreDisposedWhenClosed()
+        WriteMail("inbox", 1)
+        WriteData("count_in", "1" & vbLf)
+        Dim main As 基本画面フォーム = StartMain()
+        Dim opened As New List(Of Form)
+
+        Modal(Of 設定画面フォーム)(Sub() Click(main, "Button7"), Sub(settings)
+                                                                  opened.Add(settings)
+                                                                  Click(settings, "Button3")
+                                                              End Sub)
+        Modal(Of 設定画面フォーム)(Sub() Click(main, "Button7"), Sub(settings)
+                                                                  opened.Add(settings)
+                                                                  Click(settings, "Button2")
+                                                              End Sub)
+        Modal(Of メール送信画面フォーム)(Sub() Click(main, "button3"), AddressOf opened.Add)
+        Part(Of ListView)(main, "listView1").Items(0).Selected = True
+        Pump(50)
+        Modal(Of メール送信画面フォーム)(Sub() Click(main, "Button4"), AddressOf opened.Add)
+
+        ' Checked before the harness disposes what is left: the main screen must do it itself.
+        Assert.AreEqual({True, True, True, True}, opened.Select(Function(screen) screen.IsDisposed).ToArray(), "設定 (キャンセル, 保存), メール作成, 返信")
+        Assert.IsTrue(main.Visible)
+    End Sub
+
 End Class
