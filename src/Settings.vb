@@ -43,11 +43,11 @@ Partial Public Class 設定画面フォーム
 
         Dim Message As String
         Dim flg_smtpauth_reading As String
-        Dim objConfigReaderStream As System.IO.TextReader
+        Dim objConfigReaderStream As System.IO.TextReader = Nothing
+        Dim objConfigWriterStream As System.IO.TextWriter = Nothing
 
 
         Try
-            Dim objConfigWriterStream As System.IO.TextWriter
             objConfigWriterStream = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\config", False, System.Text.Encoding.Default)
 
             objConfigWriterStream.WriteLine(TextBox8.Text)
@@ -86,6 +86,8 @@ Partial Public Class 設定画面フォーム
                 objConfigWriterStream.WriteLine("TLS")
             ElseIf (ComboBox1.Text = "TryTLS") Then
                 objConfigWriterStream.WriteLine("TryTLS")
+            Else
+                objConfigWriterStream.WriteLine()
             End If
 
             If (ComboBox2.Text = "None") Then
@@ -96,6 +98,8 @@ Partial Public Class 設定画面フォーム
                 objConfigWriterStream.WriteLine("TLS")
             ElseIf (ComboBox2.Text = "TryTLS") Then
                 objConfigWriterStream.WriteLine("TryTLS")
+            Else
+                objConfigWriterStream.WriteLine()
             End If
 
 
@@ -109,6 +113,13 @@ Partial Public Class 設定画面フォーム
 
         Catch ex As Exception
             MessageBox.Show("エラー番号001:設定保存に失敗しました。")
+            If Not objConfigWriterStream Is Nothing Then
+                objConfigWriterStream.Dispose()
+            End If
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\config") Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\config")
+            End If
+            Return
         End Try
 
         'ファイルの暗号化
@@ -184,10 +195,12 @@ Partial Public Class 設定画面フォーム
                 flg_maildelete = False
             End If
 
-            objConfigReaderStream.Close()
-
         Catch ex As Exception
             MessageBox.Show("エラー番号004:設定情報の読み出しに失敗しました。")
+        Finally
+            If Not objConfigReaderStream Is Nothing Then
+                objConfigReaderStream.Close()
+            End If
         End Try
 
         My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\config.dat.txt")
@@ -200,9 +213,8 @@ Partial Public Class 設定画面フォーム
 
         sw_bigalpha = False
 
-        DecryptFile(Application.StartupPath & "\config.dat", "!20100824#")
-
         Try
+            DecryptFile(Application.StartupPath & "\config.dat", "!20100824#")
             Dim flg_smtpauth_reading As String
             Dim objConfigReaderStream As System.IO.TextReader
             objConfigReaderStream = My.Computer.FileSystem.OpenTextFileReader(Application.StartupPath & "\config.dat.txt", System.Text.Encoding.Default)
@@ -283,7 +295,9 @@ Partial Public Class 設定画面フォーム
             TextBox4.Enabled = True
         End If
 
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\config.dat.txt")
+        If My.Computer.FileSystem.FileExists(Application.StartupPath & "\config.dat.txt") Then
+            My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\config.dat.txt")
+        End If
 
     End Sub
 

@@ -83,6 +83,7 @@ Partial Public Class メール送信画面フォーム
                 smtp = New SmtpClient(Server, ServerPort)
 
                 If smtp.Connect() = False Then
+                    form4Instance.Close()
                     MessageBox.Show("接続に失敗しました。")
                     Return
                 End If
@@ -106,6 +107,7 @@ Partial Public Class メール送信画面フォーム
 
                     '認証を行う
                     If smtp.Connect() = False Then
+                        form4Instance.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
@@ -132,6 +134,7 @@ Partial Public Class メール送信画面フォーム
 
                     '認証を行う
                     If smtp.Connect() = False Then
+                        form4Instance.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
@@ -158,6 +161,7 @@ Partial Public Class メール送信画面フォーム
 
                     '認証を行う
                     If smtp.Connect() = False Then
+                        form4Instance.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
@@ -184,6 +188,7 @@ Partial Public Class メール送信画面フォーム
                     form4Instance.ProgressBar1.Value = 75
                     '認証を行う
                     If smtp.Connect() = False Then
+                        form4Instance.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
@@ -297,10 +302,10 @@ Partial Public Class メール送信画面フォーム
     End Sub
 
     Private Sub smtp_CertificateValidation(ByVal sender As Object, ByVal e As CertificateValidationArgs)
-        'SSLの場合に呼び出される
+        'SSLでサーバー証明書に誤りがある場合に呼び出される
 
         'e.Cancelがtrueの時は接続を中止する
-        e.Cancel = False
+        e.Cancel = True
     End Sub
 
     Private Sub label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -337,10 +342,10 @@ Partial Public Class メール送信画面フォーム
             textSubject.Focus()
         End If
 
-        設定画面フォーム.DecryptFile(Application.StartupPath + "\config.dat", "!20100824#")
         Dim cline As String
+        Dim sr As System.IO.TextReader = Nothing
         Try
-            Dim sr As System.IO.TextReader
+            設定画面フォーム.DecryptFile(Application.StartupPath + "\config.dat", "!20100824#")
             sr = My.Computer.FileSystem.OpenTextFileReader( _
                 Application.StartupPath + "\config.dat.txt", System.Text.Encoding.Default)
 
@@ -382,12 +387,16 @@ Partial Public Class メール送信画面フォーム
                 flg_ssltls = 4
             End If
 
-            sr.Close()
-
         Catch ex As Exception
             MessageBox.Show("エラー:設定情報の読み出しに失敗しました。")
+        Finally
+            If Not sr Is Nothing Then
+                sr.Close()
+            End If
         End Try
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + "config.dat.txt")
+        If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + "config.dat.txt") Then
+            My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + "config.dat.txt")
+        End If
     End Sub
 
     Private Sub Button197_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button197.Click

@@ -43,9 +43,7 @@ Public Class 基本画面フォーム
                 PopClient.Close()
                 PopClient = Nothing
                 Return
-            End If
-
-            If PopClient.Connect() Then
+            Else
                 statusBarPanel3.Text = "接続OK"
 
                 If PopClient.IsEncrypted Then
@@ -60,46 +58,50 @@ Public Class 基本画面フォーム
             Dim mailDatas As MailData() = PopClient.MailDatas
             count_mail = mailDatas.Length
 
-            For i = 0 To mailDatas.Length - 1
-                Dim mailData As MailData = mailDatas(i)
-                statusBarPanel1.Text = "受信数  " & (i + 1).ToString & " / " & mailDatas.Length.ToString
-                ' 一覧に追加
-                listView1.Items.Add(New MailItem(mailData, count_in + 1))
-
-                ' A second reader over the same data stream collects the attachments.
-                Dim mailReader As New MailReader(mailData.DataStream, False)
-
-                Dim textfileName As String = String.Empty
-
-                If mailReader.FileCount <> 0 Then
-                    For Each file As File In mailReader.FileCollection
-                        textfileName &= file.FileName & "   (" & file.FileSize.ToString & "byte)" & vbNewLine
-                        ' The folder is named by mail number and exists only for mails that had
-                        ' files when they were received.
-                        My.Computer.FileSystem.CreateDirectory(Application.StartupPath & "\inbox\attach\" & (count_in + 1))
-                        file.FileSave(Application.StartupPath & "\inbox\attach\" & (count_in + 1))
-                    Next
-                End If
-
-                If 共通モジュール.flg_maildelete = True Then
-                    mailData.Delete()
-                End If
-
-                'カウントインをインクリメント
-                count_in += 1
-
-            Next i
-
-            PopClient.KeepAlive = True
-
             Try
-                ' The counter file is written only after every message has been processed. If an
-                ' exception leaves the loop early, the stored counter keeps its old value.
-                tw = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\count_in", False, System.Text.Encoding.Default)
-                tw.WriteLine(count_in)
-                tw.Close()
-            Catch ex As Exception
-                MessageBox.Show("エラー:count_inファイルへの書き込みに失敗しました。")
+                For i = 0 To mailDatas.Length - 1
+                    Dim mailData As MailData = mailDatas(i)
+                    statusBarPanel1.Text = "受信数  " & (i + 1).ToString & " / " & mailDatas.Length.ToString
+                    ' 一覧に追加
+                    Dim item As MailItem = CType(listView1.Items.Add(New MailItem(mailData, count_in + 1)), MailItem)
+
+                    ' A second reader over the same data stream collects the attachments.
+                    Dim mailReader As New MailReader(mailData.DataStream, False)
+
+                    Dim textfileName As String = String.Empty
+
+                    If mailReader.FileCount <> 0 Then
+                        For Each file As File In mailReader.FileCollection
+                            textfileName &= file.FileName & "   (" & file.FileSize.ToString & "byte)" & vbNewLine
+                            ' The folder is named by mail number and exists only for mails that had
+                            ' files when they were received.
+                            My.Computer.FileSystem.CreateDirectory(Application.StartupPath & "\inbox\attach\" & (count_in + 1))
+                            file.FileSave(Application.StartupPath & "\inbox\attach\" & (count_in + 1))
+                        Next
+                    End If
+
+                    ' Only a mail saved on disk is deleted from the server.
+                    If 共通モジュール.flg_maildelete = True AndAlso item.Saved Then
+                        mailData.Delete()
+                    End If
+
+                    'カウントインをインクリメント
+                    count_in += 1
+
+                Next i
+
+                PopClient.KeepAlive = True
+            Finally
+                Try
+                    ' The counter file is written after the messages have been processed, also when an
+                    ' exception leaves the loop early, so that the next receive does not reuse the
+                    ' numbers of the mails saved so far.
+                    tw = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\count_in", False, System.Text.Encoding.Default)
+                    tw.WriteLine(count_in)
+                    tw.Close()
+                Catch ex As Exception
+                    MessageBox.Show("エラー:count_inファイルへの書き込みに失敗しました。")
+                End Try
             End Try
 
         Catch ex As Exception
@@ -280,8 +282,6 @@ Public Class 基本画面フォーム
         TabControl1.DrawMode = TabDrawMode.OwnerDrawFixed
         AddHandler TabControl1.DrawItem, AddressOf TabControl1_DrawItem
 
-        設定画面フォーム.DecryptFile(Application.StartupPath & "\config.dat", "!20100824#")
-
         Dim tr As System.IO.TextReader
         Dim s As String
 
@@ -307,6 +307,7 @@ Public Class 基本画面フォーム
         End If
 
         Try
+            設定画面フォーム.DecryptFile(Application.StartupPath & "\config.dat", "!20100824#")
             tr = My.Computer.FileSystem.OpenTextFileReader(Application.StartupPath & "\config.dat.txt", System.Text.Encoding.Default)
             s = tr.ReadLine()
             s = tr.ReadLine()
@@ -331,14 +332,17 @@ Public Class 基本画面フォーム
                 flg_maildelete = False
             End If
 
-            tr.Close()
         Catch ex As Exception
             MessageBox.Show("エラー番号004:設定情報の読み出しに失敗しました。")
+        Finally
+            ' Before the read above, tr still holds the closed reader of the count file.
+            tr.Close()
         End Try
 
-        ' The file is removed whether or not the read above succeeded. DeleteFile throws if the
-        ' file does not exist.
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\config.dat.txt")
+        ' The file is removed whether or not the read above succeeded, where the decryption made it.
+        If My.Computer.FileSystem.FileExists(Application.StartupPath & "\config.dat.txt") Then
+            My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\config.dat.txt")
+        End If
 
         count_in = 0
         Try
@@ -421,7 +425,7 @@ Public Class 基本画面フォーム
         Dim s As String = tc.TabPages(e.Index).Text
         Dim b As Brush
         Dim b1 As Brush
-        If e.State = DrawItemState.Selected Then
+        If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             b = Brushes.Black
             b1 = Brushes.Cyan
 
@@ -434,7 +438,10 @@ Public Class 基本画面フォーム
         sf.LineAlignment = StringAlignment.Center
         e.Graphics.FillRectangle(b1, e.Bounds)
         Dim r As RectangleF = New RectangleF(e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
-        e.Graphics.DrawString(s, New Font("ＭＳ Ｐゴシック", 11), b, r, sf)
+        Dim f As New Font("ＭＳ Ｐゴシック", 11)
+        e.Graphics.DrawString(s, f, b, r, sf)
+        f.Dispose()
+        sf.Dispose()
     End Sub
 
     '----------------------------------------------------------------------------------------------------------------------------------
@@ -620,10 +627,12 @@ Public Class 基本画面フォーム
     Public Class MailItem
         Inherits ListViewItem
         Public MailData As MailData
+        Public Saved As Boolean
 
         ''' <summary>
         ''' f_count is the mail number used for the file name. If the header cannot be read, the
-        ''' item is left without text and no .mld file is written.
+        ''' item is left without text and no .mld file is written. Saved tells that the file was
+        ''' written.
         ''' </summary>
         Public Sub New(ByVal MailData As MailData, ByVal f_count As Integer)
             Me.MailData = MailData
@@ -652,6 +661,7 @@ Public Class 基本画面フォーム
                 tw.WriteLine(headerReader.HeaderCollection("Subject"))
                 tw.Write(mailReader.MainText)
                 tw.Close()
+                Saved = True
             Catch ex As Exception
                 MessageBox.Show("エラー:受信ファイルの保存に失敗しました。")
             End Try

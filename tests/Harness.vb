@@ -158,6 +158,8 @@ Public Module Harness
     End Sub
 
     Private Sub Watch(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
+        ' A screen whose load still shows a message box is left until the box is gone.
+        Dim boxOpen As Boolean = Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm")
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If Not shown.Contains(f) Then
                 shown.Add(f)
@@ -168,7 +170,7 @@ Public Module Harness
                     Dim buttons As MessageBoxButtons = Part(Of MessageBoxButtons)(f, "msgbox_buttons")
                     f.DialogResult = If(buttons = MessageBoxButtons.YesNo, YesNo, DialogResult.OK)
                 End If
-            ElseIf inside.ContainsKey(f.GetType().FullName) AndAlso f.Visible AndAlso seen.Add(f) Then
+            ElseIf Not boxOpen AndAlso inside.ContainsKey(f.GetType().FullName) AndAlso f.Visible AndAlso seen.Add(f) Then
                 ' A timer does not tick again while its own tick runs: another one watches meanwhile.
                 Using nested As New System.Windows.Forms.Timer With {.Interval = 50}
                     AddHandler nested.Tick, AddressOf Watch

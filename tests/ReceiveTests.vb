@@ -96,6 +96,27 @@ Public Class ReceiveTests
         Assert.AreEqual(1, Mailbox().Count)
     End Sub
 
+    <Test()>
+    Public Sub ReceiveLeavesOnTheServerWhatItCouldNotSave()
+        WriteSettings(ServerSettings(deleteAfter:=True))
+        Deliver(JapaneseMail())
+        Directory.Delete(DataPath("inbox/maildata"))
+        Dim main As 基本画面フォーム = StartMain()
+
+        Click(main, "button1")
+        Assert.AreEqual(1, Mailbox().Count, "a mail whose file could not be written stays on the server")
+
+        ' A file without a name stops the receive at the second mail, after the first was saved.
+        Directory.CreateDirectory(DataPath("inbox/maildata"))
+        Dim unnamed As MimeMessage = MailWithFile()
+        unnamed.Attachments.OfType(Of MimePart)().Single().FileName = Nothing
+        Deliver(unnamed)
+        Click(main, "button1")
+
+        Assert.AreEqual("2", ReadData("count_in").Trim(), "the saved mail keeps its number")
+        Assert.AreEqual({"memo"}, Mailbox().Select(Function(mail) mail.Subject).ToArray())
+    End Sub
+
     Private Shared Sub WriteReceived(ByVal count As Integer)
         For i As Integer = 1 To count
             WriteData("inbox/maildata/" & i & ".mld", "2026/12/0" & i & " 10:00:00" & vbLf & "from" & i & "@localhost" & vbLf & "subject " & i & vbLf & "body " & i)

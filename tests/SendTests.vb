@@ -112,9 +112,10 @@ Public Class SendTests
         StringAssert.Contains("sasl_username=testuser", logged)
     End Sub
 
-    <Test()>
-    Public Sub SendWithAWrongPasswordFilesNothing()
-        WriteSettings(ServerSettings(smtpAuth:=True, password:="wrong"))
+    <TestCase("wrong", "None", "2525")>
+    <TestCase("testpass", "SSL", "2466")>
+    Public Sub SendWithAWrongPasswordOrAnUntrustedCertificateFilesNothing(ByVal password As String, ByVal security As String, ByVal port As String)
+        WriteSettings(ServerSettings(smtpAuth:=True, password:=password, smtpSecurity:=security, smtpPort:=port))
         Dim main As 基本画面フォーム = StartMain()
 
         SendFromCompose(main)

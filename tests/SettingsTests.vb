@@ -85,6 +85,24 @@ Public Class SettingsTests
     End Sub
 
     <Test()>
+    Public Sub WithoutASettingsFileTheScreensOpenAndSaveWritesOne()
+        File.Delete(DataPath("config.dat"))
+        Dim main As 基本画面フォーム = StartMain()
+        Modal(Of メール送信画面フォーム)(Sub() Click(main, "button3"), Sub(compose) Assert.IsTrue(compose.Visible))
+        Modal(Of 設定画面フォーム)(Sub() Click(main, "Button7"),
+                               Sub(settings)
+                                   Field(settings, "TextBox1").Text = "2525"
+                                   Field(settings, "TextBox2").Text = "1110"
+                                   Click(settings, "Button2")
+                               End Sub)
+
+        Assert.AreEqual({"エラー番号004:設定情報の読み出しに失敗しました。", "エラー:設定情報の読み出しに失敗しました。",
+                         "エラー番号002:設定情報の読み出しに失敗しました。", "設定内容を暗号化して保存しました。"}, Boxes)
+        Assert.AreEqual({"", "", "2525", "1110", "", "", "", "", "False", "", "", "AUTO", "", "", "False"}, ReadSettings())
+        Assert.IsFalse(File.Exists(DataPath("config.dat.txt")))
+    End Sub
+
+    <Test()>
     Public Sub CancelLeavesTheSettingsFile()
         Dim before() As Byte = File.ReadAllBytes(DataPath("config.dat"))
         InSettings(Sub(settings)
