@@ -25,18 +25,16 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         ' Consonant key first, then vowel key, each pressed and released before the next one.
-        ' Swapping the pairs would type a different sequence. &H53 is the virtual-key code for S,
-        ' because letter codes match their uppercase ASCII values.
-        win32api.keybd_event(&H53, 0, &H0, 0)
+        ' Swapping the pairs would type a different sequence.
+        win32api.keybd_event(Keys.S, 0, &H0, 0)
         ' Flag &H2 is the key-up flag, and &H0 on the line above is key-down. A press without its
         ' release would leave the key held down for later input.
-        win32api.keybd_event(&H53, 0, &H2, 0)
+        win32api.keybd_event(Keys.S, 0, &H2, 0)
         ' The 10 ms pause after each key blocks the UI thread. The keys are queued and reach the
         ' text box only after this handler returns.
         Threading.Thread.Sleep(10)
-        ' &H45 is the virtual-key code for E.
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -55,11 +53,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H53, 0, &H0, 0)
-        win32api.keybd_event(&H53, 0, &H2, 0)
+        win32api.keybd_event(Keys.S, 0, &H0, 0)
+        win32api.keybd_event(Keys.S, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -76,11 +74,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H5A, 0, &H0, 0)
-        win32api.keybd_event(&H5A, 0, &H2, 0)
+        win32api.keybd_event(Keys.Z, 0, &H0, 0)
+        win32api.keybd_event(Keys.Z, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -98,11 +96,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H5A, 0, &H0, 0)
-        win32api.keybd_event(&H5A, 0, &H2, 0)
+        win32api.keybd_event(Keys.Z, 0, &H0, 0)
+        win32api.keybd_event(Keys.Z, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -119,11 +117,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H5A, 0, &H0, 0)
-        win32api.keybd_event(&H5A, 0, &H2, 0)
+        win32api.keybd_event(Keys.Z, 0, &H0, 0)
+        win32api.keybd_event(Keys.Z, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H55, 0, &H0, 0)
-        win32api.keybd_event(&H55, 0, &H2, 0)
+        win32api.keybd_event(Keys.U, 0, &H0, 0)
+        win32api.keybd_event(Keys.U, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -141,11 +139,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H5A, 0, &H0, 0)
-        win32api.keybd_event(&H5A, 0, &H2, 0)
+        win32api.keybd_event(Keys.Z, 0, &H0, 0)
+        win32api.keybd_event(Keys.Z, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -162,11 +160,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H5A, 0, &H0, 0)
-        win32api.keybd_event(&H5A, 0, &H2, 0)
+        win32api.keybd_event(Keys.Z, 0, &H0, 0)
+        win32api.keybd_event(Keys.Z, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -185,11 +183,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H54, 0, &H0, 0)
-        win32api.keybd_event(&H54, 0, &H2, 0)
+        win32api.keybd_event(Keys.T, 0, &H0, 0)
+        win32api.keybd_event(Keys.T, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -204,11 +202,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H54, 0, &H0, 0)
-        win32api.keybd_event(&H54, 0, &H2, 0)
+        win32api.keybd_event(Keys.T, 0, &H0, 0)
+        win32api.keybd_event(Keys.T, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -225,11 +223,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H54, 0, &H0, 0)
-        win32api.keybd_event(&H54, 0, &H2, 0)
+        win32api.keybd_event(Keys.T, 0, &H0, 0)
+        win32api.keybd_event(Keys.T, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H55, 0, &H0, 0)
-        win32api.keybd_event(&H55, 0, &H2, 0)
+        win32api.keybd_event(Keys.U, 0, &H0, 0)
+        win32api.keybd_event(Keys.U, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -247,11 +245,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H54, 0, &H0, 0)
-        win32api.keybd_event(&H54, 0, &H2, 0)
+        win32api.keybd_event(Keys.T, 0, &H0, 0)
+        win32api.keybd_event(Keys.T, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -269,11 +267,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H54, 0, &H0, 0)
-        win32api.keybd_event(&H54, 0, &H2, 0)
+        win32api.keybd_event(Keys.T, 0, &H0, 0)
+        win32api.keybd_event(Keys.T, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -290,11 +288,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H44, 0, &H0, 0)
-        win32api.keybd_event(&H44, 0, &H2, 0)
+        win32api.keybd_event(Keys.D, 0, &H0, 0)
+        win32api.keybd_event(Keys.D, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     Private Sub ButtonEx39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEx39.Click
@@ -308,11 +306,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H44, 0, &H0, 0)
-        win32api.keybd_event(&H44, 0, &H2, 0)
+        win32api.keybd_event(Keys.D, 0, &H0, 0)
+        win32api.keybd_event(Keys.D, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -329,11 +327,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H44, 0, &H0, 0)
-        win32api.keybd_event(&H44, 0, &H2, 0)
+        win32api.keybd_event(Keys.D, 0, &H0, 0)
+        win32api.keybd_event(Keys.D, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H55, 0, &H0, 0)
-        win32api.keybd_event(&H55, 0, &H2, 0)
+        win32api.keybd_event(Keys.U, 0, &H0, 0)
+        win32api.keybd_event(Keys.U, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -350,11 +348,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H44, 0, &H0, 0)
-        win32api.keybd_event(&H44, 0, &H2, 0)
+        win32api.keybd_event(Keys.D, 0, &H0, 0)
+        win32api.keybd_event(Keys.D, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -372,11 +370,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H44, 0, &H0, 0)
-        win32api.keybd_event(&H44, 0, &H2, 0)
+        win32api.keybd_event(Keys.D, 0, &H0, 0)
+        win32api.keybd_event(Keys.D, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -395,11 +393,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H4E, 0, &H0, 0)
-        win32api.keybd_event(&H4E, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, &H0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     Private Sub ButtonEx54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEx54.Click
@@ -413,11 +411,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H4E, 0, &H0, 0)
-        win32api.keybd_event(&H4E, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, &H0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -434,11 +432,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H4E, 0, &H0, 0)
-        win32api.keybd_event(&H4E, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, &H0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H55, 0, &H0, 0)
-        win32api.keybd_event(&H55, 0, &H2, 0)
+        win32api.keybd_event(Keys.U, 0, &H0, 0)
+        win32api.keybd_event(Keys.U, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -455,11 +453,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H4E, 0, &H0, 0)
-        win32api.keybd_event(&H4E, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, &H0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -477,11 +475,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H4E, 0, &H0, 0)
-        win32api.keybd_event(&H4E, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, &H0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -498,11 +496,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H48, 0, &H0, 0)
-        win32api.keybd_event(&H48, 0, &H2, 0)
+        win32api.keybd_event(Keys.H, 0, &H0, 0)
+        win32api.keybd_event(Keys.H, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -517,11 +515,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H48, 0, &H0, 0)
-        win32api.keybd_event(&H48, 0, &H2, 0)
+        win32api.keybd_event(Keys.H, 0, &H0, 0)
+        win32api.keybd_event(Keys.H, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -538,11 +536,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H48, 0, &H0, 0)
-        win32api.keybd_event(&H48, 0, &H2, 0)
+        win32api.keybd_event(Keys.H, 0, &H0, 0)
+        win32api.keybd_event(Keys.H, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H55, 0, &H0, 0)
-        win32api.keybd_event(&H55, 0, &H2, 0)
+        win32api.keybd_event(Keys.U, 0, &H0, 0)
+        win32api.keybd_event(Keys.U, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -559,11 +557,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H48, 0, &H0, 0)
-        win32api.keybd_event(&H48, 0, &H2, 0)
+        win32api.keybd_event(Keys.H, 0, &H0, 0)
+        win32api.keybd_event(Keys.H, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -580,11 +578,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H48, 0, &H0, 0)
-        win32api.keybd_event(&H48, 0, &H2, 0)
+        win32api.keybd_event(Keys.H, 0, &H0, 0)
+        win32api.keybd_event(Keys.H, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -602,11 +600,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H42, 0, &H0, 0)
-        win32api.keybd_event(&H42, 0, &H2, 0)
+        win32api.keybd_event(Keys.B, 0, &H0, 0)
+        win32api.keybd_event(Keys.B, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     Private Sub ButtonEx64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEx64.Click
@@ -620,11 +618,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H42, 0, &H0, 0)
-        win32api.keybd_event(&H42, 0, &H2, 0)
+        win32api.keybd_event(Keys.B, 0, &H0, 0)
+        win32api.keybd_event(Keys.B, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -641,11 +639,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H42, 0, &H0, 0)
-        win32api.keybd_event(&H42, 0, &H2, 0)
+        win32api.keybd_event(Keys.B, 0, &H0, 0)
+        win32api.keybd_event(Keys.B, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H55, 0, &H0, 0)
-        win32api.keybd_event(&H55, 0, &H2, 0)
+        win32api.keybd_event(Keys.U, 0, &H0, 0)
+        win32api.keybd_event(Keys.U, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -662,11 +660,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H42, 0, &H0, 0)
-        win32api.keybd_event(&H42, 0, &H2, 0)
+        win32api.keybd_event(Keys.B, 0, &H0, 0)
+        win32api.keybd_event(Keys.B, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H45, 0, &H0, 0)
-        win32api.keybd_event(&H45, 0, &H2, 0)
+        win32api.keybd_event(Keys.E, 0, &H0, 0)
+        win32api.keybd_event(Keys.E, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -684,11 +682,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H42, 0, &H0, 0)
-        win32api.keybd_event(&H42, 0, &H2, 0)
+        win32api.keybd_event(Keys.B, 0, &H0, 0)
+        win32api.keybd_event(Keys.B, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H4F, 0, &H0, 0)
-        win32api.keybd_event(&H4F, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, &H0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
     ''' <summary>
@@ -705,11 +703,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H50, 0, &H0, 0)
-        win32api.keybd_event(&H50, 0, &H2, 0)
+        win32api.keybd_event(Keys.P, 0, &H0, 0)
+        win32api.keybd_event(Keys.P, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H41, 0, &H0, 0)
-        win32api.keybd_event(&H41, 0, &H2, 0)
+        win32api.keybd_event(Keys.A, 0, &H0, 0)
+        win32api.keybd_event(Keys.A, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -724,11 +722,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.[On]
             textBody.Focus()
         End If
-        win32api.keybd_event(&H50, 0, &H0, 0)
-        win32api.keybd_event(&H50, 0, &H2, 0)
+        win32api.keybd_event(Keys.P, 0, &H0, 0)
+        win32api.keybd_event(Keys.P, 0, &H2, 0)
         Threading.Thread.Sleep(10)
-        win32api.keybd_event(&H49, 0, &H0, 0)
-        win32api.keybd_event(&H49, 0, &H2, 0)
+        win32api.keybd_event(Keys.I, 0, &H0, 0)
+        win32api.keybd_event(Keys.I, 0, &H2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 #End Region    'ひらがな

@@ -31,15 +31,14 @@ Partial Public Class メール送信画面フォーム
         ' Types "pu", which the IME in romaji input turns into ぷ. The letters give kana only in
         ' romaji input; in kana-key input the same virtual keys map to other kana. Each key is
         ' sent as a press (flag 0) and then a release (flag 2, KEYEVENTF_KEYUP). Without the
-        ' release the key would stay reported as held. CByte is in range for letter keys, which
-        ' are 65 to 90.
-        win32api.keybd_event(CByte(Keys.P), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.P), CByte(0), 2, 0)
+        ' release the key would stay reported as held.
+        win32api.keybd_event(Keys.P, 0, 0, 0)
+        win32api.keybd_event(Keys.P, 0, 2, 0)
         ' This handler runs on the UI thread, so the box reads the injected keys only after the
         ' handler returns.
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -58,11 +57,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "pe", which the IME turns into ぺ.
-        win32api.keybd_event(CByte(Keys.P), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.P), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.P, 0, 0, 0)
+        win32api.keybd_event(Keys.P, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.E), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.E), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -81,11 +80,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "po", which the IME turns into ぽ.
-        win32api.keybd_event(CByte(Keys.P), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.P), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.P, 0, 0, 0)
+        win32api.keybd_event(Keys.P, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -104,11 +103,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "ma", which the IME turns into ま.
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.M, 0, 0, 0)
+        win32api.keybd_event(Keys.M, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -127,11 +126,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "mi", which the IME turns into み.
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.M, 0, 0, 0)
+        win32api.keybd_event(Keys.M, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.I), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.I), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -150,11 +149,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "mu", which the IME turns into む.
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.M, 0, 0, 0)
+        win32api.keybd_event(Keys.M, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -173,11 +172,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "me", which the IME turns into め.
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.M, 0, 0, 0)
+        win32api.keybd_event(Keys.M, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.E), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.E), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -196,11 +195,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "mo", which the IME turns into も.
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.M), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.M, 0, 0, 0)
+        win32api.keybd_event(Keys.M, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -220,11 +219,11 @@ Partial Public Class メール送信画面フォーム
 
 
         ' Types "ya", which the IME turns into や.
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Y, 0, 0, 0)
+        win32api.keybd_event(Keys.Y, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -243,11 +242,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "yu", which the IME turns into ゆ.
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Y, 0, 0, 0)
+        win32api.keybd_event(Keys.Y, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -266,11 +265,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "yo", which the IME turns into よ.
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Y, 0, 0, 0)
+        win32api.keybd_event(Keys.Y, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -290,14 +289,14 @@ Partial Public Class メール送信画面フォーム
 
         ' The x prefix asks the IME for the small kana, so "xya" gives ゃ rather than や. This lets
         ' the small form be typed on its own, without a preceding syllable.
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Y, 0, 0, 0)
+        win32api.keybd_event(Keys.Y, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -316,14 +315,14 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "xyu", which gives the small ゅ.
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Y, 0, 0, 0)
+        win32api.keybd_event(Keys.Y, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -342,14 +341,14 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "xyo", which gives the small ょ.
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Y), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Y, 0, 0, 0)
+        win32api.keybd_event(Keys.Y, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -368,14 +367,14 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "xwa", which gives the small ゎ.
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.W), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.W), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.W, 0, 0, 0)
+        win32api.keybd_event(Keys.W, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -395,14 +394,14 @@ Partial Public Class メール送信画面フォーム
 
         ' Types "xtu", which gives the small っ on its own. It does not depend on doubling the next
         ' consonant, so it works at the end of a word too.
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.X), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.T), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.T), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.T, 0, 0, 0)
+        win32api.keybd_event(Keys.T, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -421,11 +420,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "ra", which the IME turns into ら.
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.R, 0, 0, 0)
+        win32api.keybd_event(Keys.R, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -444,11 +443,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "ri", which the IME turns into り.
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.R, 0, 0, 0)
+        win32api.keybd_event(Keys.R, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.I), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.I), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -467,11 +466,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "ru", which the IME turns into る.
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.R, 0, 0, 0)
+        win32api.keybd_event(Keys.R, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.U), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -490,11 +489,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "re", which the IME turns into れ.
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.R, 0, 0, 0)
+        win32api.keybd_event(Keys.R, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.E), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.E), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -513,11 +512,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "ro", which the IME turns into ろ.
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.R), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.R, 0, 0, 0)
+        win32api.keybd_event(Keys.R, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -536,11 +535,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "wa", which the IME turns into わ.
-        win32api.keybd_event(CByte(Keys.W), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.W), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.W, 0, 0, 0)
+        win32api.keybd_event(Keys.W, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.A), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -559,11 +558,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' Types "wo", which the IME turns into を.
-        win32api.keybd_event(CByte(Keys.W), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.W), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.W, 0, 0, 0)
+        win32api.keybd_event(Keys.W, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.O), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -584,11 +583,11 @@ Partial Public Class メール送信画面フォーム
 
         ' A single n is held pending by the IME, because it could still start a な-row syllable.
         ' The second n commits ん at once. For example, n then a gives な, but nn then a gives んあ.
-        win32api.keybd_event(CByte(Keys.N), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.N), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.N, 0, 0, 0)
+        win32api.keybd_event(Keys.N, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CByte(Keys.N), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.N), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.N, 0, 0, 0)
+        win32api.keybd_event(Keys.N, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -610,8 +609,8 @@ Partial Public Class メール送信画面フォーム
         ' Keys.OemQuestion is the slash key (VK_OEM_2). Here the IME is left on, so the key goes
         ' through the IME's own symbol mapping. The character typed therefore differs from what
         ' the same key gives with the IME off.
-        win32api.keybd_event(CByte(Keys.OemQuestion), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.OemQuestion), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, 0, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -636,8 +635,8 @@ Partial Public Class メール送信画面フォーム
 
         ' Keys.Oemtilde is VK_OEM_3, and its character depends on the keyboard layout. It is a
         ' backquote on a US layout and @ on a Japanese layout.
-        win32api.keybd_event(CByte(Keys.Oemtilde), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Oemtilde), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -658,13 +657,13 @@ Partial Public Class メール送信画面フォーム
         ' Shift goes down before the digit and comes up after it. Releasing Shift first would type
         ' the plain digit. Leaving out the release would keep Shift held for all later input.
         ' Keys.ShiftKey (16, VK_SHIFT) is used here, not Keys.Shift, because Keys.Shift is the
-        ' modifier flag &H10000 and CType to Byte would overflow.
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 0, 0)
+        ' modifier flag &H10000, which does not fit the Byte key code.
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
         ' Shifted digits depend on the layout: Shift+7 gives & on a US layout and ' on a Japanese
         ' layout.
-        win32api.keybd_event(CByte(Keys.D7), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.D7), CByte(0), 2, 0)
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.D7, 0, 0, 0)
+        win32api.keybd_event(Keys.D7, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -682,11 +681,11 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
 
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 0, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
         ' Shift+2 gives @ on a US layout and " on a Japanese layout.
-        win32api.keybd_event(CByte(Keys.D2), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.D2), CByte(0), 2, 0)
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.D2, 0, 0, 0)
+        win32api.keybd_event(Keys.D2, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -704,11 +703,11 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
 
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 0, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
         ' Shift+4 gives $ on both US and Japanese layouts.
-        win32api.keybd_event(CByte(Keys.D4), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.D4), CByte(0), 2, 0)
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.D4, 0, 0, 0)
+        win32api.keybd_event(Keys.D4, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -726,11 +725,11 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
 
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 0, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
         ' Shift+6 gives ^ on a US layout and & on a Japanese layout.
-        win32api.keybd_event(CByte(Keys.D6), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.D6), CByte(0), 2, 0)
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.D6, 0, 0, 0)
+        win32api.keybd_event(Keys.D6, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -749,11 +748,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
 
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 0, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
         ' Shift+5 gives % on both US and Japanese layouts.
-        win32api.keybd_event(CByte(Keys.D5), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.D5), CByte(0), 2, 0)
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.D5, 0, 0, 0)
+        win32api.keybd_event(Keys.D5, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -771,11 +770,11 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
 
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 0, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
         ' Shift+3 gives # on both US and Japanese layouts.
-        win32api.keybd_event(CByte(Keys.D3), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.D3), CByte(0), 2, 0)
-        win32api.keybd_event(CType(Keys.ShiftKey, Byte), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.D3, 0, 0, 0)
+        win32api.keybd_event(Keys.D3, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -796,8 +795,8 @@ Partial Public Class メール送信画面フォーム
 
         ' Keys.Oem5 is VK_OEM_5. It is the backslash key on a US layout and the yen-sign key on a
         ' Japanese layout.
-        win32api.keybd_event(CByte(Keys.Oem5), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Oem5), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Oem5, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem5, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -819,8 +818,8 @@ Partial Public Class メール送信画面フォーム
 
         ' Keys.Divide is the numeric-pad divide key, which types / whatever the main keyboard
         ' layout is.
-        win32api.keybd_event(CByte(Keys.Divide), CByte(0), 0, 0)
-        win32api.keybd_event(CByte(Keys.Divide), CByte(0), 2, 0)
+        win32api.keybd_event(Keys.Divide, 0, 0, 0)
+        win32api.keybd_event(Keys.Divide, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub

@@ -25,10 +25,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(75, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(75, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         ' Each key goes down with flag 0 and up with flag 2 (KEYEVENTF_KEYUP) before the next one
         ' goes down, so the IME sees two separate taps. The consonant has to come first because
         ' romaji composition holds "k" until a vowel arrives. Sending A then K would give ア
@@ -56,10 +56,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(75, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(75, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -82,10 +82,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(75, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(75, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -108,10 +108,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(75, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(75, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -134,10 +134,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(75, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(75, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.K, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -161,10 +161,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(71, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(71, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -187,10 +187,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(71, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(71, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -213,10 +213,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(71, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(71, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -239,10 +239,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(71, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(71, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -265,10 +265,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(71, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(71, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.G, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -291,10 +291,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(83, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(83, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -318,10 +318,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(83, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(83, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -344,10 +344,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(83, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(83, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -370,10 +370,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(83, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(83, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -396,10 +396,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(83, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(83, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.S, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -422,10 +422,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(90, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(90, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -449,10 +449,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(90, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(90, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -475,10 +475,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(90, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(90, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -501,10 +501,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(90, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(90, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -527,10 +527,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(90, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(90, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.Z, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -553,10 +553,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(84, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(84, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -579,10 +579,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(84, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(84, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -605,10 +605,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(84, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(84, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -631,10 +631,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(84, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(84, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -657,10 +657,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(84, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(84, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.T, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -683,10 +683,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(68, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(68, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -710,10 +710,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(68, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(68, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -737,10 +737,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(68, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(68, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -763,10 +763,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(68, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(68, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -789,10 +789,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(68, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(68, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.D, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -815,10 +815,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(78, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(78, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(65, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -841,10 +841,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(78, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(78, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(73, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -867,10 +867,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(78, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(78, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(85, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -893,10 +893,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(78, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(78, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(69, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -920,10 +920,10 @@ Partial Public Class メール送信画面フォーム
                 End If
             End If
         End If
-        共通モジュール.win32api.keybd_event(78, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(78, 0, 2, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 0, 0)
-        共通モジュール.win32api.keybd_event(79, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.N, 0, 2, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 0, 0)
+        共通モジュール.win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub

@@ -26,12 +26,12 @@ Partial Public Class メール送信画面フォーム
 
         ' keybd_event takes the key code as a byte, so codes must stay within 0 to 255. Flag 0
         ' presses the key and &H2 releases it.
-        win32api.keybd_event(87, 0, 0, 0)
+        win32api.keybd_event(Keys.W, 0, 0, 0)
         ' Every press needs its matching release, or the key stays down for the whole system.
-        win32api.keybd_event(87, 0, &H2, 0)
+        win32api.keybd_event(Keys.W, 0, &H2, 0)
 
-        win32api.keybd_event(79, 0, 0, 0)
-        win32api.keybd_event(79, 0, &H2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, &H2, 0)
 
         ' This blocks the UI thread for 10 ms. The queued key events reach the box only once the
         ' handler returns to the message loop.
@@ -52,11 +52,11 @@ Partial Public Class メール送信画面フォーム
         End If
 
         ' The same key is sent twice, as two full press and release pairs.
-        win32api.keybd_event(78, 0, 0, 0)
-        win32api.keybd_event(78, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, 0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
 
-        win32api.keybd_event(78, 0, 0, 0)
-        win32api.keybd_event(78, 0, &H2, 0)
+        win32api.keybd_event(Keys.N, 0, 0, 0)
+        win32api.keybd_event(Keys.N, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -74,8 +74,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
 
-        win32api.keybd_event(191, 0, 0, 0)
-        win32api.keybd_event(191, 0, &H2, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, 0, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 
@@ -97,10 +97,10 @@ Partial Public Class メール送信画面フォーム
         ' Shift goes down before key 222 and comes up after 222 is released, so 222 is typed
         ' shifted. Reversing the order would send it unshifted, and dropping the last release
         ' would leave Shift held.
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(222, 0, 0, 0)
-        win32api.keybd_event(222, 0, &H2, 0)
-        win32api.keybd_event(16, 0, &H2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, &H2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 
@@ -120,8 +120,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
 
-        win32api.keybd_event(219, 0, 0, 0)
-        win32api.keybd_event(219, 0, &H2, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem4, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 
@@ -140,8 +140,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
 
-        win32api.keybd_event(221, 0, 0, 0)
-        win32api.keybd_event(221, 0, &H2, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem6, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 
@@ -160,8 +160,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
 
-        win32api.keybd_event(189, 0, 0, 0)
-        win32api.keybd_event(189, 0, &H2, 0)
+        win32api.keybd_event(Keys.OemMinus, 0, 0, 0)
+        win32api.keybd_event(Keys.OemMinus, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 
@@ -180,8 +180,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
 
-        win32api.keybd_event(&HBC, 0, 0, 0)
-        win32api.keybd_event(&HBC, 0, &H2, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 
@@ -200,8 +200,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
 
-        win32api.keybd_event(&HBE, 0, 0, 0)
-        win32api.keybd_event(&HBE, 0, &H2, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 0, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, &H2, 0)
 
         System.Threading.Thread.Sleep(10)
 

@@ -26,18 +26,18 @@ Partial Public Class メール送信画面フォーム
         If sw_bigalpha = False Then
             ' Key-down (flag 0) and then key-up (flag 2) for the same virtual key. Without the
             ' key-up, Windows treats the key as still pressed.
-            win32api.keybd_event(CLng(Keys.T), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.T), 0, 2, 0)
+            win32api.keybd_event(Keys.T, 0, 0, 0)
+            win32api.keybd_event(Keys.T, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
             ' Keys.ShiftKey is the virtual-key code of Shift. Keys.Shift is a modifier flag above
             ' the byte range and names no key. The resulting case also follows Caps Lock: with
             ' Caps Lock on, the shifted press gives lower case.
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.T), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.T), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.T, 0, 0, 0)
+            win32api.keybd_event(Keys.T, 0, 2, 0)
             ' Shift is released last, after the letter's key-up. If it stayed down, later
             ' keystrokes would come out shifted until Shift is pressed and released again.
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         ' This pause blocks the UI thread. The injected keys are read by this form's message loop
         ' only after the handler returns, so the pause does not wait for the character to appear
@@ -57,13 +57,13 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         If sw_bigalpha = False Then
-            win32api.keybd_event(CLng(Keys.U), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.U), 0, 2, 0)
+            win32api.keybd_event(Keys.U, 0, 0, 0)
+            win32api.keybd_event(Keys.U, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.U), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.U), 0, 2, 0)
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.U, 0, 0, 0)
+            win32api.keybd_event(Keys.U, 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -80,13 +80,13 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         If sw_bigalpha = False Then
-            win32api.keybd_event(CLng(Keys.V), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.V), 0, 2, 0)
+            win32api.keybd_event(Keys.V, 0, 0, 0)
+            win32api.keybd_event(Keys.V, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.V), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.V), 0, 2, 0)
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.V, 0, 0, 0)
+            win32api.keybd_event(Keys.V, 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -103,13 +103,13 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         If sw_bigalpha = False Then
-            win32api.keybd_event(CLng(Keys.W), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.W), 0, 2, 0)
+            win32api.keybd_event(Keys.W, 0, 0, 0)
+            win32api.keybd_event(Keys.W, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.W), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.W), 0, 2, 0)
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.W, 0, 0, 0)
+            win32api.keybd_event(Keys.W, 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -126,13 +126,13 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         If sw_bigalpha = False Then
-            win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
+            win32api.keybd_event(Keys.X, 0, 0, 0)
+            win32api.keybd_event(Keys.X, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.X, 0, 0, 0)
+            win32api.keybd_event(Keys.X, 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -149,13 +149,13 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         If sw_bigalpha = False Then
-            win32api.keybd_event(CLng(Keys.Y), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.Y), 0, 2, 0)
+            win32api.keybd_event(Keys.Y, 0, 0, 0)
+            win32api.keybd_event(Keys.Y, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.Y), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.Y), 0, 2, 0)
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.Y, 0, 0, 0)
+            win32api.keybd_event(Keys.Y, 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -172,13 +172,13 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         If sw_bigalpha = False Then
-            win32api.keybd_event(CLng(Keys.Z), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.Z), 0, 2, 0)
+            win32api.keybd_event(Keys.Z, 0, 0, 0)
+            win32api.keybd_event(Keys.Z, 0, 2, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.Z), 0, 0, 0)
-            win32api.keybd_event(CLng(Keys.Z), 0, 2, 0)
-            win32api.keybd_event(CLng(Keys.ShiftKey), 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.Z, 0, 0, 0)
+            win32api.keybd_event(Keys.Z, 0, 2, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         End If
         System.Threading.Thread.Sleep(10)
     End Sub
@@ -199,8 +199,8 @@ Partial Public Class メール送信画面フォーム
             textBody.Focus()
         End If
         ' Keys.D0 to Keys.D9 are the digit keys on the main row, not the numeric keypad.
-        win32api.keybd_event(CLng(Keys.D0), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D0), 0, 2, 0)
+        win32api.keybd_event(Keys.D0, 0, 0, 0)
+        win32api.keybd_event(Keys.D0, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -215,8 +215,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D1), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D1), 0, 2, 0)
+        win32api.keybd_event(Keys.D1, 0, 0, 0)
+        win32api.keybd_event(Keys.D1, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -231,8 +231,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D2), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D2), 0, 2, 0)
+        win32api.keybd_event(Keys.D2, 0, 0, 0)
+        win32api.keybd_event(Keys.D2, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -247,8 +247,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D3), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D3), 0, 2, 0)
+        win32api.keybd_event(Keys.D3, 0, 0, 0)
+        win32api.keybd_event(Keys.D3, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -263,8 +263,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D4), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D4), 0, 2, 0)
+        win32api.keybd_event(Keys.D4, 0, 0, 0)
+        win32api.keybd_event(Keys.D4, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -279,8 +279,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D5), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D5), 0, 2, 0)
+        win32api.keybd_event(Keys.D5, 0, 0, 0)
+        win32api.keybd_event(Keys.D5, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -295,8 +295,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D6), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D6), 0, 2, 0)
+        win32api.keybd_event(Keys.D6, 0, 0, 0)
+        win32api.keybd_event(Keys.D6, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -311,8 +311,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D7), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D7), 0, 2, 0)
+        win32api.keybd_event(Keys.D7, 0, 0, 0)
+        win32api.keybd_event(Keys.D7, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -327,8 +327,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D8), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D8), 0, 2, 0)
+        win32api.keybd_event(Keys.D8, 0, 0, 0)
+        win32api.keybd_event(Keys.D8, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -343,8 +343,8 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.Off
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.D9), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.D9), 0, 2, 0)
+        win32api.keybd_event(Keys.D9, 0, 0, 0)
+        win32api.keybd_event(Keys.D9, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -368,13 +368,13 @@ Partial Public Class メール送信画面フォーム
         End If
         ' The two keys make up one romaji pair. With the input method on they stay in the open
         ' composition, and nothing in these handlers commits or converts it.
-        win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         ' A pause separates the consonant from the vowel, the same as after each single key in the
         ' letter and digit buttons.
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.A), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.A), 0, 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -389,11 +389,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.I), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.I), 0, 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -408,11 +408,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.U), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.U), 0, 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -427,11 +427,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.E), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.E), 0, 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -446,11 +446,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.X), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.X), 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.O), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.O), 0, 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -469,11 +469,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.K), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.K), 0, 2, 0)
+        win32api.keybd_event(Keys.K, 0, 0, 0)
+        win32api.keybd_event(Keys.K, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.A), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.A), 0, 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -488,11 +488,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.K), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.K), 0, 2, 0)
+        win32api.keybd_event(Keys.K, 0, 0, 0)
+        win32api.keybd_event(Keys.K, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.I), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.I), 0, 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -508,11 +508,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.K), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.K), 0, 2, 0)
+        win32api.keybd_event(Keys.K, 0, 0, 0)
+        win32api.keybd_event(Keys.K, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.U), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.U), 0, 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -528,11 +528,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.K), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.K), 0, 2, 0)
+        win32api.keybd_event(Keys.K, 0, 0, 0)
+        win32api.keybd_event(Keys.K, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.E), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.E), 0, 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -547,11 +547,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.K), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.K), 0, 2, 0)
+        win32api.keybd_event(Keys.K, 0, 0, 0)
+        win32api.keybd_event(Keys.K, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.O), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.O), 0, 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -569,11 +569,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.G), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.G), 0, 2, 0)
+        win32api.keybd_event(Keys.G, 0, 0, 0)
+        win32api.keybd_event(Keys.G, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.A), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.A), 0, 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -588,11 +588,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.G), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.G), 0, 2, 0)
+        win32api.keybd_event(Keys.G, 0, 0, 0)
+        win32api.keybd_event(Keys.G, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.I), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.I), 0, 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -608,11 +608,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.G), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.G), 0, 2, 0)
+        win32api.keybd_event(Keys.G, 0, 0, 0)
+        win32api.keybd_event(Keys.G, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.U), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.U), 0, 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
 
     End Sub
@@ -628,11 +628,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.G), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.G), 0, 2, 0)
+        win32api.keybd_event(Keys.G, 0, 0, 0)
+        win32api.keybd_event(Keys.G, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.E), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.E), 0, 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -647,11 +647,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.G), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.G), 0, 2, 0)
+        win32api.keybd_event(Keys.G, 0, 0, 0)
+        win32api.keybd_event(Keys.G, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.O), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.O), 0, 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -669,11 +669,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.S), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.S), 0, 2, 0)
+        win32api.keybd_event(Keys.S, 0, 0, 0)
+        win32api.keybd_event(Keys.S, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.A), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.A), 0, 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -688,11 +688,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.S), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.S), 0, 2, 0)
+        win32api.keybd_event(Keys.S, 0, 0, 0)
+        win32api.keybd_event(Keys.S, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.I), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.I), 0, 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 
@@ -707,11 +707,11 @@ Partial Public Class メール送信画面フォーム
             textBody.ImeMode = Windows.Forms.ImeMode.On
             textBody.Focus()
         End If
-        win32api.keybd_event(CLng(Keys.S), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.S), 0, 2, 0)
+        win32api.keybd_event(Keys.S, 0, 0, 0)
+        win32api.keybd_event(Keys.S, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
-        win32api.keybd_event(CLng(Keys.U), 0, 0, 0)
-        win32api.keybd_event(CLng(Keys.U), 0, 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         System.Threading.Thread.Sleep(10)
     End Sub
 

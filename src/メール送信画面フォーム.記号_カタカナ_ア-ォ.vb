@@ -22,8 +22,8 @@ Partial Public Class メール送信画面フォーム
         End If
         ' Flag 0 presses the key and flag 2 releases it. Every press needs its matching release,
         ' or Windows treats the key as still held down.
-        win32api.keybd_event(106, 0, 0, 0)
-        win32api.keybd_event(106, 0, 2, 0)
+        win32api.keybd_event(Keys.Multiply, 0, 0, 0)
+        win32api.keybd_event(Keys.Multiply, 0, 2, 0)
         ' Blocks the UI thread for 10 ms after the events are queued.
         Threading.Thread.Sleep(10)
     End Sub
@@ -42,8 +42,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(107, 0, 0, 0)
-        win32api.keybd_event(107, 0, 2, 0)
+        win32api.keybd_event(Keys.Add, 0, 0, 0)
+        win32api.keybd_event(Keys.Add, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -61,8 +61,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(109, 0, 0, 0)
-        win32api.keybd_event(109, 0, 2, 0)
+        win32api.keybd_event(Keys.Subtract, 0, 0, 0)
+        win32api.keybd_event(Keys.Subtract, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -83,10 +83,10 @@ Partial Public Class メール送信画面フォーム
         End If
         ' Shift goes down before the key and comes up after it, so it is held when the key is
         ' pressed. If its release were dropped, every later key would come out shifted.
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(189, 0, 0, 0)
-        win32api.keybd_event(189, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.OemMinus, 0, 0, 0)
+        win32api.keybd_event(Keys.OemMinus, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -107,10 +107,10 @@ Partial Public Class メール送信画面フォーム
         End If
         ' Same Shift wrapping as the other shifted keys: press Shift, press and release the key,
         ' then release Shift.
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(56, 0, 0, 0)
-        win32api.keybd_event(56, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D8, 0, 0, 0)
+        win32api.keybd_event(Keys.D8, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -129,10 +129,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(57, 0, 0, 0)
-        win32api.keybd_event(57, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D9, 0, 0, 0)
+        win32api.keybd_event(Keys.D9, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -150,8 +150,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(219, 0, 0, 0)
-        win32api.keybd_event(219, 0, 2, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -169,8 +169,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(221, 0, 0, 0)
-        win32api.keybd_event(221, 0, 2, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -188,8 +188,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(222, 0, 0, 0)
-        win32api.keybd_event(222, 0, 2, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -207,8 +207,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(187, 0, 0, 0)
-        win32api.keybd_event(187, 0, 2, 0)
+        win32api.keybd_event(Keys.Oemplus, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemplus, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -226,8 +226,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(186, 0, 0, 0)
-        win32api.keybd_event(186, 0, 2, 0)
+        win32api.keybd_event(Keys.Oem1, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem1, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -245,8 +245,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(188, 0, 0, 0)
-        win32api.keybd_event(188, 0, 2, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -264,8 +264,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(190, 0, 0, 0)
-        win32api.keybd_event(190, 0, 2, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 0, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -283,10 +283,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(49, 0, 0, 0)
-        win32api.keybd_event(49, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D1, 0, 0, 0)
+        win32api.keybd_event(Keys.D1, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -304,10 +304,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(188, 0, 0, 0)
-        win32api.keybd_event(188, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -325,10 +325,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(190, 0, 0, 0)
-        win32api.keybd_event(190, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 0, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -346,10 +346,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(219, 0, 0, 0)
-        win32api.keybd_event(219, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -367,10 +367,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(221, 0, 0, 0)
-        win32api.keybd_event(221, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -388,10 +388,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(191, 0, 0, 0)
-        win32api.keybd_event(191, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, 0, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -409,10 +409,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(222, 0, 0, 0)
-        win32api.keybd_event(222, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -430,10 +430,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(220, 0, 0, 0)
-        win32api.keybd_event(220, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem5, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem5, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -451,10 +451,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(226, 0, 0, 0)
-        win32api.keybd_event(226, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem102, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem102, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -472,10 +472,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Off
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(192, 0, 0, 0)
-        win32api.keybd_event(192, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -496,8 +496,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.On
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(189, 0, 0, 0)
-        win32api.keybd_event(189, 0, 2, 0)
+        win32api.keybd_event(Keys.OemMinus, 0, 0, 0)
+        win32api.keybd_event(Keys.OemMinus, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -515,8 +515,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.On
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(188, 0, 0, 0)
-        win32api.keybd_event(188, 0, 2, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -534,8 +534,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.On
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(190, 0, 0, 0)
-        win32api.keybd_event(190, 0, 2, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 0, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -553,8 +553,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.On
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(219, 0, 0, 0)
-        win32api.keybd_event(219, 0, 2, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem4, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -572,8 +572,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.On
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(221, 0, 0, 0)
-        win32api.keybd_event(221, 0, 2, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem6, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -592,10 +592,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.On
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(16, 0, 0, 0)
-        win32api.keybd_event(222, 0, 0, 0)
-        win32api.keybd_event(222, 0, 2, 0)
-        win32api.keybd_event(16, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 2, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 2, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
@@ -616,8 +616,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Katakana
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(65, 0, 0, 0)
-        win32api.keybd_event(65, 0, 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -637,8 +637,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Katakana
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(73, 0, 0, 0)
-        win32api.keybd_event(73, 0, 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -658,8 +658,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Katakana
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(85, 0, 0, 0)
-        win32api.keybd_event(85, 0, 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -679,8 +679,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Katakana
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(69, 0, 0, 0)
-        win32api.keybd_event(69, 0, 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -700,8 +700,8 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Katakana
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(79, 0, 0, 0)
-        win32api.keybd_event(79, 0, 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -723,10 +723,10 @@ Partial Public Class メール送信画面フォーム
         End If
         ' X is fully pressed and released before A goes down, so the IME reads the two letters in
         ' typing order. Swapping them would compose A first and leave a stray X.
-        win32api.keybd_event(88, 0, 0, 0)
-        win32api.keybd_event(88, 0, 2, 0)
-        win32api.keybd_event(65, 0, 0, 0)
-        win32api.keybd_event(65, 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
+        win32api.keybd_event(Keys.A, 0, 0, 0)
+        win32api.keybd_event(Keys.A, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -742,10 +742,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.ImeMode = System.Windows.Forms.ImeMode.Katakana
             Me.textBody.Focus()
         End If
-        win32api.keybd_event(88, 0, 0, 0)
-        win32api.keybd_event(88, 0, 2, 0)
-        win32api.keybd_event(73, 0, 0, 0)
-        win32api.keybd_event(73, 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
+        win32api.keybd_event(Keys.I, 0, 0, 0)
+        win32api.keybd_event(Keys.I, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -765,10 +765,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
         ' The order X, then U must hold, with each key released before the next is pressed.
-        win32api.keybd_event(88, 0, 0, 0)
-        win32api.keybd_event(88, 0, 2, 0)
-        win32api.keybd_event(85, 0, 0, 0)
-        win32api.keybd_event(85, 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
+        win32api.keybd_event(Keys.U, 0, 0, 0)
+        win32api.keybd_event(Keys.U, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -788,10 +788,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
         ' The order X, then E must hold, with each key released before the next is pressed.
-        win32api.keybd_event(88, 0, 0, 0)
-        win32api.keybd_event(88, 0, 2, 0)
-        win32api.keybd_event(69, 0, 0, 0)
-        win32api.keybd_event(69, 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
+        win32api.keybd_event(Keys.E, 0, 0, 0)
+        win32api.keybd_event(Keys.E, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub
@@ -811,10 +811,10 @@ Partial Public Class メール送信画面フォーム
             Me.textBody.Focus()
         End If
         ' The order X, then O must hold, with each key released before the next is pressed.
-        win32api.keybd_event(88, 0, 0, 0)
-        win32api.keybd_event(88, 0, 2, 0)
-        win32api.keybd_event(79, 0, 0, 0)
-        win32api.keybd_event(79, 0, 2, 0)
+        win32api.keybd_event(Keys.X, 0, 0, 0)
+        win32api.keybd_event(Keys.X, 0, 2, 0)
+        win32api.keybd_event(Keys.O, 0, 0, 0)
+        win32api.keybd_event(Keys.O, 0, 2, 0)
         Threading.Thread.Sleep(10)
 
     End Sub

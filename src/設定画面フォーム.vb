@@ -389,13 +389,13 @@ Partial Public Class 設定画面フォーム
 
     Private Sub ButtonEx269_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx269.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H41, 0, 0, 0)
-            win32api.keybd_event(&H41, 0, &H2S, 0)
+            win32api.keybd_event(Keys.A, 0, 0, 0)
+            win32api.keybd_event(Keys.A, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H41, 0, 0, 0)
-            win32api.keybd_event(&H41, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.A, 0, 0, 0)
+            win32api.keybd_event(Keys.A, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
@@ -471,476 +471,476 @@ Partial Public Class 設定画面フォーム
 
     Private Sub ButtonEx268_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx268.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H42, 0, 0, 0)
-            win32api.keybd_event(&H42, 0, &H2S, 0)
+            win32api.keybd_event(Keys.B, 0, 0, 0)
+            win32api.keybd_event(Keys.B, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H42, 0, 0, 0)
-            win32api.keybd_event(&H42, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.B, 0, 0, 0)
+            win32api.keybd_event(Keys.B, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx267_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx267.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H43, 0, 0, 0)
-            win32api.keybd_event(&H43, 0, &H2S, 0)
+            win32api.keybd_event(Keys.C, 0, 0, 0)
+            win32api.keybd_event(Keys.C, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H43, 0, 0, 0)
-            win32api.keybd_event(&H43, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.C, 0, 0, 0)
+            win32api.keybd_event(Keys.C, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx266_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx266.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H44, 0, 0, 0)
-            win32api.keybd_event(&H44, 0, &H2S, 0)
+            win32api.keybd_event(Keys.D, 0, 0, 0)
+            win32api.keybd_event(Keys.D, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H44, 0, 0, 0)
-            win32api.keybd_event(&H44, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.D, 0, 0, 0)
+            win32api.keybd_event(Keys.D, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx265_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx265.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H45, 0, 0, 0)
-            win32api.keybd_event(&H45, 0, &H2S, 0)
+            win32api.keybd_event(Keys.E, 0, 0, 0)
+            win32api.keybd_event(Keys.E, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H45, 0, 0, 0)
-            win32api.keybd_event(&H45, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.E, 0, 0, 0)
+            win32api.keybd_event(Keys.E, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx264_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx264.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H46, 0, 0, 0)
-            win32api.keybd_event(&H46, 0, &H2S, 0)
+            win32api.keybd_event(Keys.F, 0, 0, 0)
+            win32api.keybd_event(Keys.F, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H46, 0, 0, 0)
-            win32api.keybd_event(&H46, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.F, 0, 0, 0)
+            win32api.keybd_event(Keys.F, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx263_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx263.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H47, 0, 0, 0)
-            win32api.keybd_event(&H47, 0, &H2S, 0)
+            win32api.keybd_event(Keys.G, 0, 0, 0)
+            win32api.keybd_event(Keys.G, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H47, 0, 0, 0)
-            win32api.keybd_event(&H47, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.G, 0, 0, 0)
+            win32api.keybd_event(Keys.G, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx262_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx262.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H48, 0, 0, 0)
-            win32api.keybd_event(&H48, 0, &H2S, 0)
+            win32api.keybd_event(Keys.H, 0, 0, 0)
+            win32api.keybd_event(Keys.H, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H48, 0, 0, 0)
-            win32api.keybd_event(&H48, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.H, 0, 0, 0)
+            win32api.keybd_event(Keys.H, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx261_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx261.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H49, 0, 0, 0)
-            win32api.keybd_event(&H49, 0, &H2S, 0)
+            win32api.keybd_event(Keys.I, 0, 0, 0)
+            win32api.keybd_event(Keys.I, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H49, 0, 0, 0)
-            win32api.keybd_event(&H49, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.I, 0, 0, 0)
+            win32api.keybd_event(Keys.I, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx260_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx260.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H4A, 0, 0, 0)
-            win32api.keybd_event(&H4A, 0, &H2S, 0)
+            win32api.keybd_event(Keys.J, 0, 0, 0)
+            win32api.keybd_event(Keys.J, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H4A, 0, 0, 0)
-            win32api.keybd_event(&H4A, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.J, 0, 0, 0)
+            win32api.keybd_event(Keys.J, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx259_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx259.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H4B, 0, 0, 0)
-            win32api.keybd_event(&H4B, 0, &H2S, 0)
+            win32api.keybd_event(Keys.K, 0, 0, 0)
+            win32api.keybd_event(Keys.K, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H4B, 0, 0, 0)
-            win32api.keybd_event(&H4B, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.K, 0, 0, 0)
+            win32api.keybd_event(Keys.K, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx258_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx258.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H4C, 0, 0, 0)
-            win32api.keybd_event(&H4C, 0, &H2S, 0)
+            win32api.keybd_event(Keys.L, 0, 0, 0)
+            win32api.keybd_event(Keys.L, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H4C, 0, 0, 0)
-            win32api.keybd_event(&H4C, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.L, 0, 0, 0)
+            win32api.keybd_event(Keys.L, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx257_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx257.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H4D, 0, 0, 0)
-            win32api.keybd_event(&H4D, 0, &H2S, 0)
+            win32api.keybd_event(Keys.M, 0, 0, 0)
+            win32api.keybd_event(Keys.M, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H4D, 0, 0, 0)
-            win32api.keybd_event(&H4D, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.M, 0, 0, 0)
+            win32api.keybd_event(Keys.M, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx256_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx256.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H4E, 0, 0, 0)
-            win32api.keybd_event(&H4E, 0, &H2S, 0)
+            win32api.keybd_event(Keys.N, 0, 0, 0)
+            win32api.keybd_event(Keys.N, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H4E, 0, 0, 0)
-            win32api.keybd_event(&H4E, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.N, 0, 0, 0)
+            win32api.keybd_event(Keys.N, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx255_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx255.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H4F, 0, 0, 0)
-            win32api.keybd_event(&H4F, 0, &H2S, 0)
+            win32api.keybd_event(Keys.O, 0, 0, 0)
+            win32api.keybd_event(Keys.O, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H4F, 0, 0, 0)
-            win32api.keybd_event(&H4F, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.O, 0, 0, 0)
+            win32api.keybd_event(Keys.O, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx254_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx254.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H50, 0, 0, 0)
-            win32api.keybd_event(&H50, 0, &H2S, 0)
+            win32api.keybd_event(Keys.P, 0, 0, 0)
+            win32api.keybd_event(Keys.P, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H50, 0, 0, 0)
-            win32api.keybd_event(&H50, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.P, 0, 0, 0)
+            win32api.keybd_event(Keys.P, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx253_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx253.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H51, 0, 0, 0)
-            win32api.keybd_event(&H51, 0, &H2S, 0)
+            win32api.keybd_event(Keys.Q, 0, 0, 0)
+            win32api.keybd_event(Keys.Q, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H51, 0, 0, 0)
-            win32api.keybd_event(&H51, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.Q, 0, 0, 0)
+            win32api.keybd_event(Keys.Q, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx252_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx252.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H52, 0, 0, 0)
-            win32api.keybd_event(&H52, 0, &H2S, 0)
+            win32api.keybd_event(Keys.R, 0, 0, 0)
+            win32api.keybd_event(Keys.R, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H52, 0, 0, 0)
-            win32api.keybd_event(&H52, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.R, 0, 0, 0)
+            win32api.keybd_event(Keys.R, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx251_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx251.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H53, 0, 0, 0)
-            win32api.keybd_event(&H53, 0, &H2S, 0)
+            win32api.keybd_event(Keys.S, 0, 0, 0)
+            win32api.keybd_event(Keys.S, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H53, 0, 0, 0)
-            win32api.keybd_event(&H53, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.S, 0, 0, 0)
+            win32api.keybd_event(Keys.S, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx250_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx250.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H54, 0, 0, 0)
-            win32api.keybd_event(&H54, 0, &H2S, 0)
+            win32api.keybd_event(Keys.T, 0, 0, 0)
+            win32api.keybd_event(Keys.T, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H54, 0, 0, 0)
-            win32api.keybd_event(&H54, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.T, 0, 0, 0)
+            win32api.keybd_event(Keys.T, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx249_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx249.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H55, 0, 0, 0)
-            win32api.keybd_event(&H55, 0, &H2S, 0)
+            win32api.keybd_event(Keys.U, 0, 0, 0)
+            win32api.keybd_event(Keys.U, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H55, 0, 0, 0)
-            win32api.keybd_event(&H55, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.U, 0, 0, 0)
+            win32api.keybd_event(Keys.U, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx248_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx248.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H56, 0, 0, 0)
-            win32api.keybd_event(&H56, 0, &H2S, 0)
+            win32api.keybd_event(Keys.V, 0, 0, 0)
+            win32api.keybd_event(Keys.V, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H56, 0, 0, 0)
-            win32api.keybd_event(&H56, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.V, 0, 0, 0)
+            win32api.keybd_event(Keys.V, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx247_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx247.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H57, 0, 0, 0)
-            win32api.keybd_event(&H57, 0, &H2S, 0)
+            win32api.keybd_event(Keys.W, 0, 0, 0)
+            win32api.keybd_event(Keys.W, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H57, 0, 0, 0)
-            win32api.keybd_event(&H57, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.W, 0, 0, 0)
+            win32api.keybd_event(Keys.W, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx246_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx246.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H58, 0, 0, 0)
-            win32api.keybd_event(&H58, 0, &H2S, 0)
+            win32api.keybd_event(Keys.X, 0, 0, 0)
+            win32api.keybd_event(Keys.X, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H58, 0, 0, 0)
-            win32api.keybd_event(&H58, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.X, 0, 0, 0)
+            win32api.keybd_event(Keys.X, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx245_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx245.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H59, 0, 0, 0)
-            win32api.keybd_event(&H59, 0, &H2S, 0)
+            win32api.keybd_event(Keys.Y, 0, 0, 0)
+            win32api.keybd_event(Keys.Y, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H59, 0, 0, 0)
-            win32api.keybd_event(&H59, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.Y, 0, 0, 0)
+            win32api.keybd_event(Keys.Y, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx244_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx244.Click
         If sw_bigalpha = False Then
-            win32api.keybd_event(&H5A, 0, 0, 0)
-            win32api.keybd_event(&H5A, 0, &H2S, 0)
+            win32api.keybd_event(Keys.Z, 0, 0, 0)
+            win32api.keybd_event(Keys.Z, 0, &H2S, 0)
         ElseIf sw_bigalpha = True Then
-            win32api.keybd_event(&H10, 0, 0, 0)
-            win32api.keybd_event(&H5A, 0, 0, 0)
-            win32api.keybd_event(&H5A, 0, &H2S, 0)
-            win32api.keybd_event(&H10, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+            win32api.keybd_event(Keys.Z, 0, 0, 0)
+            win32api.keybd_event(Keys.Z, 0, &H2S, 0)
+            win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         End If
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx215_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx215.Click
-        win32api.keybd_event(&HBE, 0, 0, 0)
-        win32api.keybd_event(&HBE, 0, &H2S, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, 0, 0)
+        win32api.keybd_event(Keys.OemPeriod, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx216_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx216.Click
-        win32api.keybd_event(&HBA, 0, 0, 0)
-        win32api.keybd_event(&HBA, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Oem1, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem1, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx217_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx217.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&HE2, 0, 0, 0)
-        win32api.keybd_event(&HE2, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem102, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem102, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx219_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx219.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&HC0, 0, 0, 0)
-        win32api.keybd_event(&HC0, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx220_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx220.Click
-        win32api.keybd_event(&HBC, 0, 0, 0)
-        win32api.keybd_event(&HBC, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemcomma, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx221_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx221.Click
-        win32api.keybd_event(&HBB, 0, 0, 0)
-        win32api.keybd_event(&HBB, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Oemplus, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemplus, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx222_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx222.Click
-        win32api.keybd_event(&HDE, 0, 0, 0)
-        win32api.keybd_event(&HDE, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx223_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx223.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&HDC, 0, 0, 0)
-        win32api.keybd_event(&HDC, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem5, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem5, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx224_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx224.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&HDE, 0, 0, 0)
-        win32api.keybd_event(&HDE, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem7, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx225_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx225.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&HBF, 0, 0, 0)
-        win32api.keybd_event(&HBF, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, 0, 0)
+        win32api.keybd_event(Keys.OemQuestion, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx226_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx226.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H31, 0, 0, 0)
-        win32api.keybd_event(&H31, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D1, 0, 0, 0)
+        win32api.keybd_event(Keys.D1, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx227_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx227.Click
-        win32api.keybd_event(&HDC, 0, 0, 0)
-        win32api.keybd_event(&HDC, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Oem5, 0, 0, 0)
+        win32api.keybd_event(Keys.Oem5, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx228_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx228.Click
-        win32api.keybd_event(&HC0, 0, 0, 0)
-        win32api.keybd_event(&HC0, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, 0, 0)
+        win32api.keybd_event(Keys.Oemtilde, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx229_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx229.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H33, 0, 0, 0)
-        win32api.keybd_event(&H33, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D3, 0, 0, 0)
+        win32api.keybd_event(Keys.D3, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx230_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx230.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H35, 0, 0, 0)
-        win32api.keybd_event(&H35, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D5, 0, 0, 0)
+        win32api.keybd_event(Keys.D5, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx231_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx231.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H36, 0, 0, 0)
-        win32api.keybd_event(&H36, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D6, 0, 0, 0)
+        win32api.keybd_event(Keys.D6, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx232_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx232.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H34, 0, 0, 0)
-        win32api.keybd_event(&H34, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D4, 0, 0, 0)
+        win32api.keybd_event(Keys.D4, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx233_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx233.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H32, 0, 0, 0)
-        win32api.keybd_event(&H32, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D2, 0, 0, 0)
+        win32api.keybd_event(Keys.D2, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx234_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx234.Click
-        win32api.keybd_event(&H10, 0, 0, 0)
-        win32api.keybd_event(&H37, 0, 0, 0)
-        win32api.keybd_event(&H37, 0, &H2S, 0)
-        win32api.keybd_event(&H10, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, 0, 0)
+        win32api.keybd_event(Keys.D7, 0, 0, 0)
+        win32api.keybd_event(Keys.D7, 0, &H2S, 0)
+        win32api.keybd_event(Keys.ShiftKey, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx9_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx9.Click
-        win32api.keybd_event(&H2E, 0, 0, 0)
-        win32api.keybd_event(&H2E, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Delete, 0, 0, 0)
+        win32api.keybd_event(Keys.Delete, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
     Private Sub ButtonEx10_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEx10.Click
-        win32api.keybd_event(&H8, 0, 0, 0)
-        win32api.keybd_event(&H8, 0, &H2S, 0)
+        win32api.keybd_event(Keys.Back, 0, 0, 0)
+        win32api.keybd_event(Keys.Back, 0, &H2S, 0)
         Threading.Thread.Sleep(10)
     End Sub
 
