@@ -20,7 +20,6 @@ Public Class 基本画面フォーム
 
         Try
 
-            Dim tr As System.IO.TextReader
             Dim tw As System.IO.TextWriter
 
             Dim i As Integer = 0
@@ -53,7 +52,7 @@ Public Class 基本画面フォーム
 
             Dim count_in As Integer
 
-            count_in = CInt(共通モジュール.count_in)
+            count_in = 共通モジュール.count_in
 
             Dim mailDatas As MailData() = PopClient.MailDatas
             count_mail = mailDatas.Length
@@ -136,8 +135,7 @@ Public Class 基本画面フォーム
                 s(0) = tr.ReadLine()
                 s(1) = tr.ReadLine()
                 s(2) = tr.ReadLine()
-                Dim item As String() = s
-                listView1.Items.Add(New ListViewItem(item))
+                listView1.Items.Add(New ListViewItem(s))
                 tr.Close()
                 k += 1
                 ' This is set only after the row has been added inside the same Try, so a file
@@ -166,7 +164,7 @@ Public Class 基本画面フォーム
         If count_mail = 0 Then
             MessageBox.Show("受信メールはありませんでした。")
         ElseIf count_mail > 0 Then
-            MessageBox.Show(CType(count_mail, String) & "通のメールを受信しました。")
+            MessageBox.Show(count_mail & "通のメールを受信しました。")
         End If
 
     End Sub
@@ -266,7 +264,7 @@ Public Class 基本画面フォーム
         End If
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub 基本画面フォーム_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
     End Sub
 
@@ -277,7 +275,7 @@ Public Class 基本画面フォーム
     '　説明：　外部設定情報の読み出し処理
     '
     '----------------------------------------------------------------------------------------------------------------------------------
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 基本画面フォーム_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TabControl1.SelectedIndex = 9
         TabControl1.DrawMode = TabDrawMode.OwnerDrawFixed
         AddHandler TabControl1.DrawItem, AddressOf TabControl1_DrawItem
@@ -368,8 +366,7 @@ Public Class 基本画面フォーム
                     lines(0) = tr.ReadLine()
                     lines(1) = tr.ReadLine()
                     lines(2) = tr.ReadLine()
-                    Dim item As String() = lines
-                    listView1.Items.Add(New ListViewItem(item))
+                    listView1.Items.Add(New ListViewItem(lines))
                     k += 1
                     in_mail_index(k) = j
                     tr.Close()
@@ -402,8 +399,7 @@ Public Class 基本画面フォーム
                     lines(0) = tr.ReadLine()
                     lines(1) = tr.ReadLine()
                     lines(2) = tr.ReadLine()
-                    Dim item2 As String() = lines
-                    ListView2.Items.Add(New ListViewItem(item2))
+                    ListView2.Items.Add(New ListViewItem(lines))
                     k += 1
                     out_mail_index(k) = j
                     tr.Close()
@@ -476,7 +472,7 @@ Public Class 基本画面フォーム
         ' in_mail_index is 1-based and lines up with the rows of listView1, so row index 0 maps to
         ' in_mail_index(1). For example, with count_in = 5 and mail 4 deleted, the rows show mails
         ' 5, 3, 2, 1, and selecting the second row opens 3.mld.
-        count_in_filename = CType(in_mail_index(listView1.SelectedItems(0).Index + 1), String) & ".mld"
+        count_in_filename = in_mail_index(listView1.SelectedItems(0).Index + 1) & ".mld"
 
         Try
             Dim tr As System.IO.TextReader = My.Computer.FileSystem.OpenTextFileReader(Application.StartupPath & "\inbox\maildata\" & count_in_filename, System.Text.Encoding.Default)
@@ -484,8 +480,7 @@ Public Class 基本画面フォーム
             s = tr.ReadLine()
             s = tr.ReadLine()
 
-            Dim s2 As String = ""
-            s2 = tr.ReadToEnd()
+            Dim s2 As String = tr.ReadToEnd()
 
             tr.Close()
             textBox1.Text = s2
@@ -497,7 +492,7 @@ Public Class 基本画面フォーム
         '添付ファイルオープン
 
         Dim filename As String
-        filename = CType(in_mail_index(listView1.SelectedItems(0).Index + 1), String)
+        filename = in_mail_index(listView1.SelectedItems(0).Index + 1)
 
         ' Only mails that carried attachments have this folder, so its presence decides whether to
         ' offer the dialog.
@@ -534,7 +529,7 @@ Public Class 基本画面フォーム
                     ' attach folder stay on disk, and the number is skipped the next time the list
                     ' is built.
                     Dim tw As System.IO.TextWriter = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\delete_in", True, System.Text.Encoding.Default)
-                    Dim filename As String = CType(in_mail_index(listView1.SelectedItems(0).Index + 1), String)
+                    Dim filename As String = in_mail_index(listView1.SelectedItems(0).Index + 1)
                     tw.WriteLine(filename)
                     tw.Close()
                 Catch ex As Exception
@@ -564,7 +559,7 @@ Public Class 基本画面フォーム
             If ListView2.SelectedItems.Count > 0 Then
                 Try
                     Dim tw As System.IO.TextWriter = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\delete_out", True, System.Text.Encoding.Default)
-                    Dim filename As String = CType(out_mail_index(ListView2.SelectedItems(0).Index + 1), String)
+                    Dim filename As String = out_mail_index(ListView2.SelectedItems(0).Index + 1)
                     tw.WriteLine(filename)
                     tw.Close()
                 Catch ex As Exception
@@ -597,7 +592,7 @@ Public Class 基本画面フォーム
         Dim s As String
 
         ' out_mail_index is 1-based, so the row index is shifted by one, as in the received list.
-        count_out_filename = CType(out_mail_index(ListView2.SelectedItems(0).Index + 1), String) & ".mld"
+        count_out_filename = out_mail_index(ListView2.SelectedItems(0).Index + 1) & ".mld"
 
         Try
             Dim tr As System.IO.TextReader = My.Computer.FileSystem.OpenTextFileReader(Application.StartupPath & "\outbox\maildata\" & count_out_filename, System.Text.Encoding.Default)
@@ -605,8 +600,7 @@ Public Class 基本画面フォーム
             s = tr.ReadLine()
             s = tr.ReadLine()
 
-            Dim s2 As String = ""
-            s2 = tr.ReadToEnd()
+            Dim s2 As String = tr.ReadToEnd()
 
             tr.Close()
             textBox1.Text = s2
