@@ -39,43 +39,42 @@ Partial Public Class メール送信画面フォーム
 
     Private Sub Send_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Send.Click
 
-        Dim code2 As System.Text.Encoding
         Dim sw As IO.TextWriter
         Dim i As Integer
-        Dim index3 As Integer
+        Dim index As Integer
 
 
         Try
             Dim smtp As SmtpClient
-            Dim writer2 As MailWriter
+            Dim writer As MailWriter
 
-            Dim form4Instance As New 送信中ダイアログ()
+            Dim sending_dialog As New 送信中ダイアログ()
             If count >= 8 Then
                 MessageBox.Show("送信回数が８回に達しました。")
-                form4Instance.Close()
+                sending_dialog.Close()
                 Me.Close()
             End If
-            form4Instance.Show()
-            form4Instance.ProgressBar1.Value = 0
+            sending_dialog.Show()
+            sending_dialog.ProgressBar1.Value = 0
 
-            writer2 = New MailWriter()
-            writer2.FromAddress = FromAddress
-            writer2.ToAddressList.Add(textToAddress.Text)
+            writer = New MailWriter()
+            writer.FromAddress = FromAddress
+            writer.ToAddressList.Add(textToAddress.Text)
             If TextBox1.Text <> "" Then
-                writer2.MainPart = New MultiPart(New IPart() {New TextPart(textBody.Text), _
+                writer.MainPart = New MultiPart(New IPart() {New TextPart(textBody.Text), _
                 New TKMP.Writer.FilePart(TextBox1.Text)})
             Else
-                writer2.MainPart = New TextPart(textBody.Text)
+                writer.MainPart = New TextPart(textBody.Text)
             End If
 
-            form4Instance.ProgressBar1.Value = 25
+            sending_dialog.ProgressBar1.Value = 25
             'ヘッダーの追加
-            writer2.Headers.Add("From", FromAddress)
-            writer2.Headers.Add("To", textToAddress.Text)
-            writer2.Headers.Add("Subject", textSubject.Text)
-            writer2.Headers.Add("X-Mailer", "MouseDeMail Version 1.0.0 by selvevan")
+            writer.Headers.Add("From", FromAddress)
+            writer.Headers.Add("To", textToAddress.Text)
+            writer.Headers.Add("Subject", textSubject.Text)
+            writer.Headers.Add("X-Mailer", "MouseDeMail Version 1.0.0 by selvevan")
 
-            form4Instance.ProgressBar1.Value = 50
+            sending_dialog.ProgressBar1.Value = 50
 
             'SmtpClientオブジェクトを確保する
             If flg_smtpauth = False Then
@@ -83,11 +82,11 @@ Partial Public Class メール送信画面フォーム
                 smtp = New SmtpClient(Server, ServerPort)
 
                 If smtp.Connect() = False Then
-                    form4Instance.Close()
+                    sending_dialog.Close()
                     MessageBox.Show("接続に失敗しました。")
                     Return
                 End If
-                smtp.SendMail(writer2)
+                smtp.SendMail(writer)
                 smtp.Close()
             ElseIf flg_smtpauth = True Then
                 If flg_smtpauth2 = 2 Then
@@ -107,13 +106,13 @@ Partial Public Class メール送信画面フォーム
 
                     '認証を行う
                     If smtp.Connect() = False Then
-                        form4Instance.Close()
+                        sending_dialog.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
 
                     ' クライアントからの配信方法を使用してメールサーバーに送信する
-                    smtp.SendMail(writer2)
+                    smtp.SendMail(writer)
 
                     '接続を閉じる
                     smtp.Close()
@@ -134,13 +133,13 @@ Partial Public Class メール送信画面フォーム
 
                     '認証を行う
                     If smtp.Connect() = False Then
-                        form4Instance.Close()
+                        sending_dialog.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
 
                     ' クライアントからの配信方法を使用してメールサーバーに送信する
-                    smtp.SendMail(writer2)
+                    smtp.SendMail(writer)
 
                     '接続を閉じる
                     smtp.Close()
@@ -161,13 +160,13 @@ Partial Public Class メール送信画面フォーム
 
                     '認証を行う
                     If smtp.Connect() = False Then
-                        form4Instance.Close()
+                        sending_dialog.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
 
                     ' クライアントからの配信方法を使用してメールサーバーに送信する
-                    smtp.SendMail(writer2)
+                    smtp.SendMail(writer)
 
                     '接続を閉じる
                     smtp.Close()
@@ -185,31 +184,30 @@ Partial Public Class メール送信画面フォーム
                     ElseIf flg_ssltls = 4 Then
                         smtp.AuthenticationProtocol = AuthenticationProtocols.TryTLS
                     End If
-                    form4Instance.ProgressBar1.Value = 75
+                    sending_dialog.ProgressBar1.Value = 75
                     '認証を行う
                     If smtp.Connect() = False Then
-                        form4Instance.Close()
+                        sending_dialog.Close()
                         MessageBox.Show("接続に失敗しました。")
                         Return
                     End If
 
                     ' クライアントからの配信方法を使用してメールサーバーに送信する
-                    smtp.SendMail(writer2)
+                    smtp.SendMail(writer)
                     '接続を閉じる
                     smtp.Close()
                 End If
             End If
             send_date = DateTime.Now
 
-            form4Instance.ProgressBar1.Value = 100
-            form4Instance.Close()
+            sending_dialog.ProgressBar1.Value = 100
+            sending_dialog.Close()
             MessageBox.Show("メールを送信しました")
 
             Dim sr As System.IO.TextReader
             Try
-                code2 = System.Text.Encoding.Default
                 sr = My.Computer.FileSystem.OpenTextFileReader( _
-                    Application.StartupPath & "\count_out", code2)
+                    Application.StartupPath & "\count_out", System.Text.Encoding.Default)
 
                 count_out = sr.ReadLine()
                 sr.Close()
@@ -248,9 +246,8 @@ Partial Public Class メール送信画面フォーム
             count_out = 0
 
             Try
-                code2 = System.Text.Encoding.Default
                 sr = My.Computer.FileSystem.OpenTextFileReader( _
-                    Application.StartupPath & "\count_out", code2)
+                    Application.StartupPath & "\count_out", System.Text.Encoding.Default)
 
                 count_out = sr.ReadLine()
                 sr.Close()
@@ -259,7 +256,7 @@ Partial Public Class メール送信画面フォーム
             End Try
 
             p_form.ListView2.Items.Clear()
-            index3 = 0
+            index = 0
 
             Try
                 For i = count_out To 1 Step -1
@@ -269,12 +266,12 @@ Partial Public Class メール送信画面フォーム
                         Dim items As String() = {sr.ReadLine(), sr.ReadLine(), sr.ReadLine()}
 
                         p_form.ListView2.Items.Add(New ListViewItem(items))
-                        index3 += 1
-                        out_mail_index(index3) = i
+                        index += 1
+                        out_mail_index(index) = i
                         sr.Close()
                     End If
                 Next
-                out_mail_lastindex = index3
+                out_mail_lastindex = index
             Catch ex As Exception
                 MessageBox.Show("エラー:送信済みメールの読み出しに失敗しました。")
             End Try
@@ -324,12 +321,12 @@ Partial Public Class メール送信画面フォーム
     End Sub
 
 
-    Private Sub Form2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub メール送信画面フォーム_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
     End Sub
 
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub メール送信画面フォーム_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         TopMost = True
         sw_bigalpha = False

@@ -42,7 +42,7 @@ Partial Public Class 設定画面フォーム
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
         Dim Message As String
-        Dim flg_smtpauth_reading As String
+        Dim config_line As String
         Dim objConfigReaderStream As System.IO.TextReader = Nothing
         Dim objConfigWriterStream As System.IO.TextWriter = Nothing
 
@@ -143,10 +143,10 @@ Partial Public Class 設定画面フォーム
             ss_password = objConfigReaderStream.ReadLine()
 
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "True" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "True" Then
                 flg_smtpauth = True
-            ElseIf flg_smtpauth_reading = "False" Then
+            ElseIf config_line = "False" Then
                 flg_smtpauth = False
             End If
 
@@ -155,43 +155,43 @@ Partial Public Class 設定画面フォーム
             Pass = objConfigReaderStream.ReadLine()
 
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "AUTO" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "AUTO" Then
                 flg_smtpauth2 = 1
-            ElseIf flg_smtpauth_reading = "CRAM-MD5" Then
+            ElseIf config_line = "CRAM-MD5" Then
                 flg_smtpauth2 = 2
-            ElseIf flg_smtpauth_reading = "LOGIN" Then
+            ElseIf config_line = "LOGIN" Then
                 flg_smtpauth2 = 3
-            ElseIf flg_smtpauth_reading = "PLAIN" Then
+            ElseIf config_line = "PLAIN" Then
                 flg_smtpauth2 = 4
             End If
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "None" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "None" Then
                 flg_ssltls_in = 1
-            ElseIf flg_smtpauth_reading = "SSL" Then
+            ElseIf config_line = "SSL" Then
                 flg_ssltls_in = 2
-            ElseIf flg_smtpauth_reading = "TLS" Then
+            ElseIf config_line = "TLS" Then
                 flg_ssltls_in = 3
-            ElseIf flg_smtpauth_reading = "TryTLS" Then
+            ElseIf config_line = "TryTLS" Then
                 flg_ssltls_in = 4
             End If
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "None" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "None" Then
                 flg_ssltls = 1
-            ElseIf flg_smtpauth_reading = "SSL" Then
+            ElseIf config_line = "SSL" Then
                 flg_ssltls = 2
-            ElseIf flg_smtpauth_reading = "TLS" Then
+            ElseIf config_line = "TLS" Then
                 flg_ssltls = 3
-            ElseIf flg_smtpauth_reading = "TryTLS" Then
+            ElseIf config_line = "TryTLS" Then
                 flg_ssltls = 4
             End If
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "True" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "True" Then
                 flg_maildelete = True
-            ElseIf flg_smtpauth_reading = "False" Then
+            ElseIf config_line = "False" Then
                 flg_maildelete = False
             End If
 
@@ -215,7 +215,7 @@ Partial Public Class 設定画面フォーム
 
         Try
             DecryptFile(Application.StartupPath & "\config.dat", "!20100824#")
-            Dim flg_smtpauth_reading As String
+            Dim config_line As String
             Dim objConfigReaderStream As System.IO.TextReader
             objConfigReaderStream = My.Computer.FileSystem.OpenTextFileReader(Application.StartupPath & "\config.dat.txt", System.Text.Encoding.Default)
 
@@ -228,10 +228,10 @@ Partial Public Class 設定画面フォーム
             TextBox10.Text = objConfigReaderStream.ReadLine()
             TextBox9.Text = objConfigReaderStream.ReadLine()
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "True" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "True" Then
                 CheckBox1.Checked = True
-            ElseIf flg_smtpauth_reading = "False" Then
+            ElseIf config_line = "False" Then
                 CheckBox1.Checked = False
             End If
 
@@ -239,45 +239,45 @@ Partial Public Class 設定画面フォーム
             TextBox4.Text = objConfigReaderStream.ReadLine()
 
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "CRAM-MD5" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "CRAM-MD5" Then
                 RadioButton1.Checked = True
-            ElseIf flg_smtpauth_reading = "LOGIN" Then
+            ElseIf config_line = "LOGIN" Then
                 RadioButton2.Checked = True
-            ElseIf flg_smtpauth_reading = "PLAIN" Then
+            ElseIf config_line = "PLAIN" Then
                 RadioButton3.Checked = True
-            ElseIf flg_smtpauth_reading = "AUTO" Then
+            ElseIf config_line = "AUTO" Then
                 RadioButton4.Checked = True
             End If
 
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "None" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "None" Then
                 ComboBox1.Text = "None"
-            ElseIf flg_smtpauth_reading = "SSL" Then
+            ElseIf config_line = "SSL" Then
                 ComboBox1.Text = "SSL"
-            ElseIf flg_smtpauth_reading = "TLS" Then
+            ElseIf config_line = "TLS" Then
                 ComboBox1.Text = "TLS"
-            ElseIf flg_smtpauth_reading = "TryTLS" Then
+            ElseIf config_line = "TryTLS" Then
                 ComboBox1.Text = "TryTLS"
             End If
 
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "None" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "None" Then
                 ComboBox2.Text = "None"
-            ElseIf flg_smtpauth_reading = "SSL" Then
+            ElseIf config_line = "SSL" Then
                 ComboBox2.Text = "SSL"
-            ElseIf flg_smtpauth_reading = "TLS" Then
+            ElseIf config_line = "TLS" Then
                 ComboBox2.Text = "TLS"
-            ElseIf flg_smtpauth_reading = "TryTLS" Then
+            ElseIf config_line = "TryTLS" Then
                 ComboBox2.Text = "TryTLS"
             End If
 
-            flg_smtpauth_reading = objConfigReaderStream.ReadLine()
-            If flg_smtpauth_reading = "True" Then
+            config_line = objConfigReaderStream.ReadLine()
+            If config_line = "True" Then
                 CheckBox2.Checked = True
-            ElseIf flg_smtpauth_reading = "False" Then
+            ElseIf config_line = "False" Then
                 CheckBox2.Checked = False
             End If
 
